@@ -1,0 +1,22 @@
+#!/usr/bin/env bash
+# Builds every project of the solution and runs the tests under Mono, installing first what is
+# missing (Mono, Xvfb). Prints the runner's summary as "N passed, N failed".
+set -euo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+pkgs=()
+command -v mono >/dev/null || pkgs+=(mono-complete)
+command -v xvfb-run >/dev/null || pkgs+=(xvfb xauth)
+if [ ${#pkgs[@]} -gt 0 ]; then
+  apt-get update -q
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -q "${pkgs[@]}"
+fi
+dotnet build PuntoDeVenta.sln -c Release
+cd tests/bin/Release/net48
+set +e
+xvfb-run -a mono xunit.console.exe Tests.dll -noshadow 2>&1 | tee xunit.log
+rc=${PIPESTATUS[0]}
+set -e
+read -r total errors failed skipped < <(sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' xunit.log | tail -1)
+echo "$((total - errors - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
+exit $rc

@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Builds every project of the solution and runs the tests under Mono, installing first what is
-# missing (Mono, Xvfb). Prints the runner's summary as "N passed, N failed".
+# missing (Mono, Xvfb, the CUPS PDF printer). Prints the runner's summary as "N passed, N failed".
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
@@ -11,6 +11,7 @@ if [ ${#pkgs[@]} -gt 0 ]; then
   apt-get update -q
   DEBIAN_FRONTEND=noninteractive apt-get install -y -q "${pkgs[@]}"
 fi
+bash stubs/cups-pdf.sh
 dotnet build PuntoDeVenta.sln -c Release
 cd tests/bin/Release/net48
 set +e

@@ -13,6 +13,16 @@ if [ ${#pkgs[@]} -gt 0 ]; then
 fi
 bash stubs/cups-pdf.sh
 dotnet build PuntoDeVenta.sln -c Release
+# The SQL Server stand-in, on a port of the tests' own and an empty data folder, for this run only.
+export SQLWP_PORT=${SQLWP_PORT:-14333} SQLWP_PASSWORD=Galronex2026
+export SQLWP_SERVER=127.0.0.1,$SQLWP_PORT
+datos=$(mktemp -d)
+dotnet run -c Release --no-build --project stubs/SqlServer -- --port "$SQLWP_PORT" --data "$datos" \
+  --password "$SQLWP_PASSWORD" >"$datos/server.log" 2>&1 &
+servidor=$!
+trap 'kill $servidor 2>/dev/null || true' EXIT
+for i in $(seq 1 240); do grep -q listening "$datos/server.log" && break; sleep 0.5; done
+grep -q listening "$datos/server.log" || { cat "$datos/server.log"; exit 1; }
 cd tests/bin/Release/net48
 set +e
 xvfb-run -a mono xunit.console.exe Tests.dll -noshadow 2>&1 | tee xunit.log

@@ -100,7 +100,7 @@ Partial Public Class Principal2
 
     End Sub
 
-    Private Sub Label270_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label270_Click(sender As System.Object, e As System.EventArgs) Handles Label270.Click
         Venta_Historicos()
     End Sub
 

@@ -85,8 +85,8 @@ Public Class Conexion
                     ' successful save.
                     Login2.LOADC()
                     Login2.PictureBox6.Visible = False
-                    Me.Dispose()
                     Me.Close()
+                    Me.Dispose()
 
 
                 Catch err As SqlClient.SqlException
@@ -110,8 +110,8 @@ Public Class Conexion
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     ''' <summary>

@@ -8,8 +8,8 @@ Public Class Contraseña
 
     Public Sub Aceptar_Contraseña()
         contraseñaverificar = TextBox1.Text
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
@@ -17,15 +17,15 @@ Public Class Contraseña
     End Sub
 
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub Contraseña_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
             Case Keys.Enter
                 e.SuppressKeyPress = True
                 Aceptar_Contraseña()

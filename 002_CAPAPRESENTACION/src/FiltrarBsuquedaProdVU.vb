@@ -33,8 +33,8 @@ Public Class FiltrarBsuquedaProdVU
         Principal2.TextBox9.Text = DataGridView1.Rows(fila).Cells(0).Value
         Principal2.Label8.Text = "Filtro : " & DataGridView1.Rows(fila).Cells(1).Value & "    "
         Principal2.Label8.Visible = True
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
@@ -62,13 +62,13 @@ Public Class FiltrarBsuquedaProdVU
     Private Sub FiltrarBsuquedaProdVU_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

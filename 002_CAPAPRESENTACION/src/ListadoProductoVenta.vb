@@ -39,8 +39,8 @@ Public Class ListadoProductoVenta
             Exit Sub
         End If
         Principal2.Agregar_Producto_Venta(DataGridView1.Rows(fila).Cells(0).Value)
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
@@ -68,13 +68,13 @@ Public Class ListadoProductoVenta
     Private Sub ListadoProductoVenta_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -29,8 +29,8 @@ Public Class ListadoProductoVentaI
         End If
         Principal2.TextBox28.Text = DataGridView1.Rows(fila).Cells(0).Value
         Principal2.MostrarKardexProducto()
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
@@ -58,13 +58,13 @@ Public Class ListadoProductoVentaI
     Private Sub ListadoProductoVentaI_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

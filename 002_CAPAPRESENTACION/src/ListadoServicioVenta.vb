@@ -34,8 +34,8 @@ Public Class ListadoServicioVenta
         If mensaje <> "" Then
             MsgBox(mensaje, MsgBoxStyle.Exclamation, "SERVICIOS")
         End If
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
@@ -63,13 +63,13 @@ Public Class ListadoServicioVenta
     Private Sub ListadoServicioVenta_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -27,8 +27,8 @@ Public Class ListadoVendedorVenta
         End If
         Principal2.Label171.Text = Convert.ToString(DataGridView1.Rows(fila).Cells("CODIGO").Value)
         Principal2.Label173.Text = Convert.ToString(DataGridView1.Rows(fila).Cells("DESCRIPCION").Value)
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
@@ -56,13 +56,13 @@ Public Class ListadoVendedorVenta
     Private Sub ListadoVendedorVenta_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -281,8 +281,8 @@ Public Class MovimientoInventario
             Exit Sub
         End If
         Guardar_Movimiento(Almacen(), Almacen_Destino())
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     ''' <summary>
@@ -305,13 +305,13 @@ Public Class MovimientoInventario
     Private Sub MovimientoInventario_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -109,8 +109,8 @@ Public Class MtnCatalogo
             Exit Sub
         End If
         Principal2.Filtrar_Productos(Lista + 1, Convert.ToString(DataGridView1.Rows(fila).Cells(1).Value))
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Function Fila_Elegida() As Integer
@@ -158,13 +158,13 @@ Public Class MtnCatalogo
     Private Sub MtnCatalogo_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

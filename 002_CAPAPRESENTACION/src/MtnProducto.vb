@@ -16,9 +16,11 @@ Public Class MtnProducto
 
     ''' <summary>
     ''' Fills a list with VEN_LISTADOS option 160 + lista (0 departments, 1 categories,
-    ''' 2 suppliers, 3 warehouses); codigos receives the CODIGO of each item.
+    ''' 2 suppliers, 3 warehouses); codigos receives the CODIGO of each item. The item whose code is
+    ''' porOmision (or the first) is chosen; without porOmision none is.
     ''' </summary>
-    Private Sub Llenar_Lista(ByVal combo As ComboBox, ByVal lista As Integer, ByVal codigos As List(Of String))
+    Private Sub Llenar_Lista(ByVal combo As ComboBox, ByVal lista As Integer, ByVal codigos As List(Of String),
+                             Optional ByVal porOmision As String = Nothing)
         Principal2.objentidade.OpcionListado = 160 + lista
         Principal2.objentidade.Buscar = ""
         combo.Items.Clear()
@@ -31,16 +33,19 @@ Public Class MtnProducto
                 codigos.Add(Convert.ToString(fila("CODIGO")))
             End If
         Next
-        If combo.Items.Count > 0 Then
-            combo.SelectedIndex = 0
+        If porOmision IsNot Nothing And combo.Items.Count > 0 Then
+            combo.SelectedIndex = Math.Max(0, codigos.IndexOf(porOmision))
         End If
     End Sub
 
+    ''' <summary>
+    ''' Category 1 (GENERAL) and warehouse 1 unless another is chosen; no department or supplier.
+    ''' </summary>
     Private Sub Cargar_Listas()
-        Llenar_Lista(ComboBox1, 1, codigosCategoria)
+        Llenar_Lista(ComboBox1, 1, codigosCategoria, "1")
         Llenar_Lista(ComboBox2, 0, Nothing)
         Llenar_Lista(ComboBox3, 2, codigosProveedor)
-        Llenar_Lista(ComboBox4, 3, codigosAlmacen)
+        Llenar_Lista(ComboBox4, 3, codigosAlmacen, "1")
     End Sub
 
     ''' <summary>
@@ -217,8 +222,8 @@ Public Class MtnProducto
             MsgBox(aviso, MsgBoxStyle.Exclamation, "PRODUCTOS")
             Exit Sub
         End If
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
@@ -234,13 +239,13 @@ Public Class MtnProducto
     Private Sub MtnProducto_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -23,20 +23,20 @@ Public Class NotasConfig
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Guardar_Notas()
         MsgBox("NOTAS GUARDADAS", MsgBoxStyle.Information, "NOTAS")
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub NotasConfig_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -56,8 +56,8 @@ Public Class PreciosVenta12
         fila.Cells(6).Value = Math.Round(fila.Cells(4).Value * precio, 2)
         fila.Cells(7).Value = Math.Round(precio / porcentaje, 2)
         Principal2.Calcular_Totales()
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -75,13 +75,13 @@ Public Class PreciosVenta12
     Private Sub PreciosVenta12_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -42,10 +42,14 @@ Partial Public Class Principal2
     End Sub
 
     ''' <summary>
-    ''' F2 Inventario.
+    ''' F2 Inventario: the catalogue is loaded when it is the page shown.
     ''' </summary>
     Public Sub Menu_Opcion_2()
-        Seleccionar_Seccion(1, "INVENTARIO")
+        If Seleccionar_Seccion(1, "INVENTARIO") Then
+            If TabControl4.SelectedIndex = 0 Then
+                Mostrar_Productos()
+            End If
+        End If
     End Sub
 
     ''' <summary>

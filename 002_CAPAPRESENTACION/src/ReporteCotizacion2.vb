@@ -25,8 +25,8 @@ Public Class ReporteCotizacion2
     Private Sub ReporteCotizacion_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                MyBase.Dispose()
                 Me.Close()
+                MyBase.Dispose()
                 Exit Select
         End Select
     End Sub
@@ -121,8 +121,8 @@ Public Class ReporteCotizacion2
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        MyBase.Dispose()
         Me.Close()
+        MyBase.Dispose()
     End Sub
 
 #End Region

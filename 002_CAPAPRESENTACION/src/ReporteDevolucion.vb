@@ -22,7 +22,7 @@ Public Class ReporteDevolucion
     Private Sub ReporteTicket_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case (e.KeyData)
             ' KeyPreview is set on the form, so Escape closes it even when the viewer has focus.
-            Case Keys.Escape : Me.Dispose() : Close()
+            Case Keys.Escape : Close() : Me.Dispose()
         End Select
     End Sub
 
@@ -115,6 +115,6 @@ Public Class ReporteDevolucion
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose() : Close()
+        Close() : Me.Dispose()
     End Sub
 End Class

@@ -21,12 +21,12 @@ Public Class ReporteDocumento_M_IP
         ' This fires even while the report viewer has focus, because the form sets KeyPreview.
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -17,13 +17,13 @@ Public Class ReporteDocumento_M_IT
     Private Sub ReporteDocumento_M_I_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -45,8 +45,8 @@ Public Class ReporteHistorialCliente
         Me.ReportViewer1.RefreshReport()
     End Sub
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
     Private Function DatosTabla1() As DataTable
         ' The connection is set before each Fill; ClearBeforeFill replaces SACONF rows.
@@ -59,8 +59,8 @@ Public Class ReporteHistorialCliente
         ' KeyData includes modifiers, so Shift+Escape does not close.
         Select Case KEY
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 End Class

@@ -6,8 +6,8 @@ Public Class ReporteInventarioBajo
     Private Sub ReporteInventarioBajo_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
     ''' <summary>
@@ -70,8 +70,8 @@ Public Class ReporteInventarioBajo
     End Function
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
 End Class

@@ -9,8 +9,8 @@ Public Class ReporteKardex
         Dim key As Keys = e.KeyData
         Select Case key
             Case Keys.Escape
-                Dispose()
                 Me.Close()
+                Dispose()
         End Select
     End Sub
 
@@ -90,7 +90,7 @@ Public Class ReporteKardex
     End Function
 
     Private Sub PictureBox1_Click(sender As Object, e As System.EventArgs) Handles PictureBox1.Click
-        Dispose()
         Me.Close()
+        Dispose()
     End Sub
 End Class

@@ -9,8 +9,8 @@ Public Class ReporteMovimientoInventarioP
         tecla = e.KeyData
         Select Case tecla
             Case Keys.Escape
-                Dispose()
                 Me.Close()
+                Dispose()
         End Select
     End Sub
     Private Sub ReporteCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -72,8 +72,8 @@ Public Class ReporteMovimientoInventarioP
         Return Me.BD_GalronexDataSet.SACONF
     End Function
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Dispose()
         Me.Close()
+        Dispose()
     End Sub
 
     Private Sub ReportViewer1_Load(sender As Object, e As EventArgs) Handles ReportViewer1.Load

@@ -7,8 +7,8 @@ Public Class ReporteProductos
         Select Case e.KeyData
             ' Escape reaches the form because KeyPreview is True.
             Case Keys.Escape
-                MyBase.Dispose()
                 Close()
+                MyBase.Dispose()
         End Select
     End Sub
 
@@ -81,8 +81,8 @@ Public Class ReporteProductos
     End Function
 
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
-        MyBase.Dispose()
         Close()
+        MyBase.Dispose()
     End Sub
 
 

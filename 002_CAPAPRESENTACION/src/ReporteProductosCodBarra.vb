@@ -31,8 +31,8 @@ Public Class ReporteProductosCodBarra
     Private Sub ReporteVentaProductos_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 
@@ -108,8 +108,8 @@ Public Class ReporteProductosCodBarra
 
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
 
     End Sub
 End Class

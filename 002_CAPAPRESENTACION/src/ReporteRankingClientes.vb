@@ -7,8 +7,8 @@ Public Class ReporteRankingClientes
             ' 27 is Escape; KeyData includes modifiers, so Shift+Escape does not match. KeyPreview
             ' lets the form see the key before the viewer does.
             Case 27
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
 
     End Sub
@@ -56,8 +56,8 @@ Public Class ReporteRankingClientes
     End Function
 
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
    

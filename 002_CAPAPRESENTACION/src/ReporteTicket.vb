@@ -25,7 +25,7 @@ Public Class ReporteTicket
     Private Sub ReporteTicket_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose() : Me.Close()
+                Me.Close() : Me.Dispose()
         End Select
     End Sub
 
@@ -105,6 +105,6 @@ Public Class ReporteTicket
     End Sub
 
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
-        Me.Dispose() : Me.Close()
+        Me.Close() : Me.Dispose()
     End Sub
 End Class

@@ -23,8 +23,8 @@ Public Class ReporteTicket2
     Private Sub ReporteTicket2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Dispose()
                 Me.Close()
+                Dispose()
         End Select
     End Sub
 
@@ -104,7 +104,7 @@ Public Class ReporteTicket2
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Dispose()
         Me.Close()
+        Dispose()
     End Sub
 End Class

@@ -16,8 +16,8 @@ Public Class ReporteTicketL
         Dim t As Keys = e.KeyData
         Select Case t
             Case Keys.Escape
-                Dispose()
                 Close()
+                Dispose()
         End Select
     End Sub
 
@@ -102,7 +102,7 @@ Public Class ReporteTicketL
 
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -5,8 +5,8 @@ Public Class ReporteTransaccionesV
         Dim keyCode As Keys = e.KeyData
         Select Case keyCode
             Case Keys.Escape
-                Dispose()
                 Me.Close()
+                Dispose()
         End Select
     End Sub
 
@@ -81,7 +81,7 @@ Public Class ReporteTransaccionesV
     End Function
 
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
-        Dispose()
         Me.Close()
+        Dispose()
     End Sub
 End Class

@@ -63,8 +63,8 @@ Public Class ReporteUtilidadProductos
     End Sub
 
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
     Private Function DatosTabla1() As DataTable
         ' The connection string must be set before Fill. ClearBeforeFill replaces the rows on each
@@ -80,8 +80,8 @@ Public Class ReporteUtilidadProductos
         'PARA CERRARLA CON LA TECLA DE ESCAPE
         Select Case (e.KeyData)
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
 
     End Sub

@@ -74,8 +74,8 @@ Public Class ReporteVentaProductos
 
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
     Private Function DatosTabla1() As DataTable
         ' The connection string is set on every call, before Fill; ClearBeforeFill replaces the
@@ -87,8 +87,8 @@ Public Class ReporteVentaProductos
     Private Sub ReporteVentaProductos_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
     End Sub
 End Class

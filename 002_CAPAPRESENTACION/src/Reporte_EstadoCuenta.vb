@@ -14,12 +14,12 @@ Public Class Reporte_EstadoCuenta
     Private Sub ReporteDocumento_M_I_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case (e.KeyData)
             Case Keys.Escape
-                Dispose()
                 Me.Close()
+                Dispose()
         End Select
     End Sub
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Dispose()
         Me.Close()
+        Dispose()
     End Sub
 End Class

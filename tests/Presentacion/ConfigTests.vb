@@ -8,6 +8,7 @@ Public Class ConfigTests
     Private ReadOnly p As CAPA_PRESENTACION.Principal2
 
     Public Sub New(base As BaseDatos)
+        CAPA_NEGOCIO.Datos.mm = BaseDatos.Cadena
         Assert.True(CAPA_PRESENTACION.My.MyProject.Forms.Login2.Ingresar("ADMIN", "admin"))
         p = CAPA_PRESENTACION.My.MyProject.Forms.Principal2
         p.Show()

@@ -56,6 +56,15 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Get
         End Property
 
+        ' The container is the canvas behind its parent's other controls (the designers add some
+        ' controls after it, e.g. the buttons of Principal2's TabPage7 and TabPage24).
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then
+                AddHandler Parent.ControlAdded, Sub() SendToBack()
+                SendToBack()
+            End If
+        End Sub
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             For Each s As Shape In lista

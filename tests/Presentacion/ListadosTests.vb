@@ -157,6 +157,15 @@ Public Class ListadosTests
         Assert.Equal(Date.Today, CDate(CStr(p.DataGridView10.Rows(0).Cells(0).Value).Substring(0, 10)))
         Assert.Equal(Texto(15D), p.Label99.Text)
         Assert.Equal(Texto(10D), p.Label101.Text)
+        ' El reporte copia la grilla; la celda 0 se corta a la fecha.
+        CAPA_NEGOCIO.Datos.mm = BaseDatos.Cadena
+        Dim reporte As New CAPA_PRESENTACION.ReporteVentaProductos
+        reporte.Show()
+        Dim copia = CType(reporte.ReportViewer1.LocalReport.DataSources.First(Function(f) f.Name = "DataSet2").Value, List(Of CAPA_ENTIDAD.ReporteDatos))
+        reporte.Close()
+        Assert.Equal(2, copia.Count)
+        Assert.Equal(Date.Today.ToString("yyyy-MM-dd"), copia(0).d1)
+        Assert.Equal("PRODUCTO " & codigo, copia(0).d4)
 
         p.DateTimePicker6.Value = Date.Today.AddDays(-3)
         p.DateTimePicker5.Value = Date.Today.AddDays(-1)

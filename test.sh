@@ -25,9 +25,9 @@ for i in $(seq 1 240); do grep -q listening "$datos/server.log" && break; sleep 
 grep -q listening "$datos/server.log" || { cat "$datos/server.log"; exit 1; }
 cd tests/bin/Release/net48
 set +e
-timeout 1800 xvfb-run -a mono xunit.console.exe Tests.dll -noshadow 2>&1 | tee xunit.log
+timeout 1800 xvfb-run -a mono xunit.console.exe Tests.dll -noshadow 2>&1 | tee "$datos/xunit.log"
 rc=${PIPESTATUS[0]}
 set -e
-read -r total errors failed skipped < <(sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' xunit.log | tail -1)
+read -r total errors failed skipped < <(sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$datos/xunit.log" | tail -1)
 echo "$((total - errors - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
 exit $rc

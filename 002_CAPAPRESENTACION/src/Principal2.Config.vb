@@ -92,6 +92,8 @@ Partial Public Class Principal2
         objentidade.Buscar = ""
         Dim opciones As DataTable = objnegocio.VEN_LISTADO(objentidade)
         If opciones.Rows.Count = 0 Then
+            txtNombreImpresora.Text = ""
+            TEMA1()
             Exit Sub
         End If
         Dim fila As DataRow = opciones.Rows(0)
@@ -113,8 +115,22 @@ Partial Public Class Principal2
         TextBox30.Text = Convert.ToString(fila("Moneda"))
         If Convert.ToString(fila("Tema")) = "TEMA2" Then
             cbcolor.SelectedIndex = 1
+            TEMA2()
         Else
             cbcolor.SelectedIndex = 0
+            TEMA1()
+        End If
+        txtNombreImpresora.Text = IIf(CheckBox24.Checked, Convert.ToString(fila("ImpresoraTicket")), "")
+
+        ' The ticket notes (NotasConfig) that a new sale starts with.
+        objentidade.OpcionListado = 53
+        Dim notas As DataTable = objnegocio.VEN_LISTADO(objentidade)
+        If notas.Rows.Count > 0 Then
+            CNota1.Text = Convert.ToString(notas.Rows(0)(0))
+            CNota2.Text = Convert.ToString(notas.Rows(0)(1))
+            CNota3.Text = Convert.ToString(notas.Rows(0)(2))
+            CNota4.Text = Convert.ToString(notas.Rows(0)(3))
+            CNota5.Text = Convert.ToString(notas.Rows(0)(4))
         End If
     End Sub
 

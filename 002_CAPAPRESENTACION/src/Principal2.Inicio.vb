@@ -27,33 +27,10 @@ Partial Public Class Principal2
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "EMPRESA")
         End Try
 
-        Mostrar_Numero_Ticket()
-
-        ' The saved options (printers and theme), when a settings row exists.
-        objentidade.OpcionListado = 94
-        objentidade.Buscar = ""
-        Dim opciones As DataTable = objnegocio.VEN_LISTADO(objentidade)
-        If opciones.Rows.Count > 0 Then
-            Dim fila As DataRow = opciones.Rows(0)
-            txtNombreImpresora.Text = Convert.ToString(fila("ImpresoraTicket"))
-            Dim a4 As String = Convert.ToString(fila("ImpresoraA4"))
-            If a4 <> "" Then
-                cboImpresoraA4.Items.Add(a4)
-                cboImpresoraA4.SelectedIndex = 0
-            End If
-            If Convert.ToString(fila("Tema")) = "TEMA2" Then
-                cbcolor.SelectedIndex = 1
-                TEMA2()
-            Else
-                cbcolor.SelectedIndex = 0
-                TEMA1()
-            End If
-        Else
-            txtNombreImpresora.Text = ""
-            TEMA1()
-        End If
-        ' The other saved options (ticket, points, currency, quotation) into Configuracion > General.
+        ' The saved options: printers, theme, ticket notes and the rest of Configuracion > General.
         Cargar_Opciones()
+        ' An empty sale with the configured notes and the next ticket number.
+        Nueva_Venta()
 
         TabControl1.SelectedIndex = 0
         Me.ActiveControl = TxtCodigoBarra

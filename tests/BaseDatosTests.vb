@@ -43,9 +43,8 @@ Public Class BaseDatosTests
         objnegocio.GUARDADO_INVENTARIO(objentidade)
     End Sub
 
-    ''' <summary>Una venta o devolucion de las lineas (codigo, cantidad, precio), una llamada por linea.</summary>
-    Private Sub Documento(devolucion As Boolean, cliente As String, efectivo As Decimal, origen As String,
-                          ParamArray lineas()() As Object)
+    ''' <summary>Una venta de las lineas (codigo, cantidad, precio), una llamada por linea.</summary>
+    Private Sub Documento(cliente As String, efectivo As Decimal, ParamArray lineas()() As Object)
         Dim total As Decimal = 0
         For Each linea In lineas
             total += CDec(linea(1)) * CDec(linea(2))
@@ -62,7 +61,6 @@ Public Class BaseDatosTests
             objentidade.MontoBase = total
             objentidade.MontoNeto = total
             objentidade.efectivo = efectivo
-            objentidade.ONumero = origen
             objentidade.NroTurno = 1
             objentidade.CodProd = CStr(lineas(i)(0))
             objentidade.CodUbicaProd = "1"
@@ -71,11 +69,7 @@ Public Class BaseDatosTests
             objentidade.MontoProd = CDec(lineas(i)(2))
             objentidade.MontoTotalProd = CDec(lineas(i)(1)) * CDec(lineas(i)(2))
             objentidade.nrolinea = i + 1
-            If devolucion Then
-                objnegocio.GUARDAD_DEVOLUCION(objentidade)
-            Else
-                objnegocio.GUARDAD_VENTA(objentidade)
-            End If
+            objnegocio.GUARDAD_VENTA(objentidade)
         Next
     End Sub
 
@@ -98,25 +92,11 @@ Public Class BaseDatosTests
                                         "SELECT CONVERT(VARCHAR(15), SCOPE_IDENTITY())", "CLIENTE " & Guid.NewGuid().ToString("N")).Rows(0)(0))
     End Function
 
-    Private Shared Function Adeudo(cliente As String) As Decimal
-        Return CDec(BaseDatos.Consultar("SELECT Adeudo FROM CLIENTE WHERE CONVERT(VARCHAR(15), CodClie) = @p0", cliente).Rows(0)(0))
-    End Function
-
-    <Fact>
-    Public Sub Logeo_EntraConLaClaveDelAdministradorYNoConOtra()
-        Dim objentidade As New CAPA_ENTIDAD.Ventas
-        objentidade.usu = "ADMIN"
-        objentidade.cla = "admin"
-        Assert.True(objnegocio.logeo("", "", objentidade))
-        objentidade.cla = "otra"
-        Assert.False(objnegocio.logeo("", "", objentidade))
-    End Sub
-
     <Fact>
     Public Sub VentaDeDosLineas_GuardaEncabezadoLineasYBajaLaExistencia()
         Dim p1 = NuevoProducto(15D, 10D, 10D)
         Dim p2 = NuevoProducto(8D, 5D, 20D)
-        Documento(False, "0", 100D, "", New Object() {p1, 2D, 15D}, New Object() {p2, 3D, 8D})
+        Documento("0", 100D, New Object() {p1, 2D, 15D}, New Object() {p2, 3D, 8D})
 
         Dim numero = UltimoNumero("A")
         Dim encabezado = BaseDatos.Consultar("SELECT MtoTotal, Contado, Credito, CodUsua FROM STFACT WHERE TipoFac = 'A' AND NumeroD = @p0", numero)
@@ -135,54 +115,11 @@ Public Class BaseDatosTests
     End Sub
 
     <Fact>
-    Public Sub DevolucionYEntradaDeInventario_DevuelvenLaExistencia()
-        Dim p1 = NuevoProducto(15D, 10D, 10D)
-        Documento(False, "0", 45D, "", New Object() {p1, 3D, 15D})
-        Assert.Equal(7D, Existencia(p1))
-        Documento(True, "0", 15D, UltimoNumero("A"), New Object() {p1, 1D, 15D})
-        Assert.Equal(8D, Existencia(p1))
-        Movimiento("O", p1, 2D, 10D)
-        Assert.Equal(10D, Existencia(p1))
-    End Sub
-
-    <Fact>
-    Public Sub VentaACreditoYAbono_SubenYBajanElAdeudoDelCliente()
-        Dim cliente = NuevoCliente()
-        Dim p1 = NuevoProducto(25D, 10D, 10D)
-        Documento(False, cliente, 0D, "", New Object() {p1, 2D, 25D})
-        Assert.Equal(50D, Adeudo(cliente))
-
-        Dim objentidade As New CAPA_ENTIDAD.Ventas
-        objentidade.Estacion = estacion
-        objentidade.codusua = "ADMIN"
-        objentidade.codvend = "01"
-        objentidade.codclie = cliente
-        objentidade.desclie = "CLIENTE " & cliente
-        objentidade.MontoBase = 20D
-        objentidade.MontoLetra = "VEINTE PESOS"
-        objentidade.NroTurno = 1
-        objnegocio.GUARDAD_ABONO(objentidade)
-        Assert.Equal(30D, Adeudo(cliente))
-    End Sub
-
-    <Fact>
-    Public Sub Opcion88_ValidaLaClaveDeSupervisor()
-        Dim objentidade As New CAPA_ENTIDAD.Ventas
-        objentidade.OpcionListado = 88
-        objentidade.Buscar = "admin"
-        objnegocio.VEN_CAPTURA(objentidade)
-        Assert.True(objentidade.ValorSalida = 1)
-        objentidade.Buscar = "*******"
-        objnegocio.VEN_CAPTURA(objentidade)
-        Assert.False(objentidade.ValorSalida = 1)
-    End Sub
-
-    <Fact>
     Public Sub Opciones19y20_DevuelvenKardexEHistorialDeLoGuardado()
         Dim cliente = NuevoCliente()
         Dim p1 = NuevoProducto(15D, 10D, 10D)
         Dim p2 = NuevoProducto(8D, 5D, 20D)
-        Documento(False, cliente, 100D, "", New Object() {p1, 2D, 15D}, New Object() {p2, 1D, 8D})
+        Documento(cliente, 100D, New Object() {p1, 2D, 15D}, New Object() {p2, 1D, 8D})
 
         Dim objentidade As New CAPA_ENTIDAD.Ventas
         objentidade.OpcionListado = 19

@@ -18,6 +18,7 @@ Public Class FiltrarBsuquedaProdVU
         ' CLAVE, DESCRIPCION and CATEGORIA are shown.
         For i As Integer = 3 To DataGridView1.ColumnCount - 1
             DataGridView1.Columns(i).Visible = False
+            DataGridView1.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
         Next
     End Sub
 

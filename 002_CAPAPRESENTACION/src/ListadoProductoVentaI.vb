@@ -17,6 +17,7 @@ Public Class ListadoProductoVentaI
         ' CLAVE, DESCRIPCION, CATEGORIA, UNIDAD and EXISTEN are shown; the rest stay hidden.
         For i As Integer = 5 To DataGridView1.ColumnCount - 1
             DataGridView1.Columns(i).Visible = False
+            DataGridView1.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
         Next
     End Sub
 

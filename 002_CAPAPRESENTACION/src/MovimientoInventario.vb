@@ -79,6 +79,7 @@ Public Class MovimientoInventario
         Principal2.objentidade.dato2 = Almacen()
         DataGridView1.DataSource = Principal2.objnegocio.VEN_LISTADO_3(Principal2.objentidade)
         DataGridView1.Columns(5).Visible = False
+        DataGridView1.Columns(5).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
     End Sub
 
     ''' <summary>

@@ -25,8 +25,10 @@ Public Class Pedido
         ' CLAVE, DESCRIPCION, CATEGORIA, UNIDAD, EXISTEN and CostAct are shown.
         For i As Integer = 5 To DataGridView1.ColumnCount - 1
             DataGridView1.Columns(i).Visible = False
+            DataGridView1.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
         Next
         DataGridView1.Columns(7).Visible = True
+        DataGridView1.Columns(7).AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
         DataGridView1.Columns(7).HeaderText = "COSTO"
     End Sub
 

@@ -11,8 +11,8 @@ Public Class PreciosVenta12
     End Sub
 
     ''' <summary>
-    ''' VEN_LISTADOS option 30: the product's description and its prices Precio1, PrecioU2 and
-    ''' PrecioU3. A price of 0 cannot be chosen.
+    ''' VEN_LISTADOS option 30: the product's description and its prices Precio1, Precio2 and
+    ''' Precio3. A price of 0 cannot be chosen.
     ''' </summary>
     Public Sub Mostrar_Precios()
         Principal2.objentidade.OpcionListado = 30

@@ -421,6 +421,7 @@ Partial Public Class Principal2
     End Sub
 
     Private Sub Label8_Click(sender As System.Object, e As System.EventArgs) Handles Label8.Click
+        TextBox9.Text = ""
         Producto_Periodo()
 
     End Sub

@@ -241,8 +241,8 @@ Partial Public Class Principal2
                "EXISTENCIA : " & existencia.ToString("##,##0.##") & vbCrLf &
                "COSTO : " & Dinero(p("CostAct")) & vbCrLf &
                "PRECIO 1 : " & Dinero(p("Precio1")) & vbCrLf &
-               "PRECIO 2 : " & Dinero(p("PrecioU2")) & vbCrLf &
-               "PRECIO 3 : " & Dinero(p("PrecioU3")) & vbCrLf &
+               "PRECIO MENUDEO : " & Dinero(p("PrecioU2")) & vbCrLf &
+               "PRECIO MAYOREO : " & Dinero(p("PrecioU3")) & vbCrLf &
                "IMPUESTO : " & impuesto & vbCrLf &
                "PROVEEDOR : " & Convert.ToString(p("proveedor")) & " " & Convert.ToString(p("contacto"))
     End Function

@@ -22,6 +22,7 @@ Partial Public Class Principal2
         DataGridView3.DataSource = objnegocio.VEN_LISTADO_3(objentidade)
         For Each i As Integer In New Integer() {2, 8, 9, 11, 12, 13, 14, 15}
             DataGridView3.Columns(i).Visible = False
+            DataGridView3.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
         Next
         For Each i As Integer In New Integer() {6, 7, 10, 16, 17, 18}
             DataGridView3.Columns(i).DefaultCellStyle.Format = "##,##0.00"
@@ -68,6 +69,30 @@ Partial Public Class Principal2
         MtnCatalogo.Mantener(lista)
         MtnCatalogo.ShowDialog()
         Mostrar_Productos()
+    End Sub
+
+    ''' <summary>
+    ''' Inventario > Catalogo: selects TabPage10, moves the white indicator under "Catálogo" and
+    ''' lists it.
+    ''' </summary>
+    Public Sub Invetarion_Opcion_1()
+        TabControl4.SelectedIndex = 0
+        Panel29.Visible = True
+        Panel6.Visible = False
+        Panel4.Visible = False
+        Panel77.Visible = False
+        Panel79.Visible = False
+        Panel35.Visible = False
+        Panel31.Visible = False
+        Mostrar_Productos()
+    End Sub
+
+    Private Sub Label30_Click(sender As System.Object, e As System.EventArgs) Handles Label30.Click
+        Invetarion_Opcion_1()
+    End Sub
+
+    Private Sub Panel30_Click(sender As System.Object, e As System.EventArgs) Handles Panel30.Click
+        Invetarion_Opcion_1()
     End Sub
 
     Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click

@@ -443,7 +443,8 @@ Partial Public Class Principal2
             Return "EL TICKET EN ESPERA N° " & numero & " NO EXISTE"
         End If
         For Each l As DataRow In lineas.Rows
-            Agregar_Linea(l, l("CANTIDAD"), l("EXISTEN"), "", 0)
+            ' A line held at its promotional price keeps the mark that refuses another price.
+            Agregar_Linea(l, l("CANTIDAD"), l("EXISTEN"), IIf(l("PrecioPro") > 0 And l("PRECIO") = l("PrecioPro"), "G", ""), 0)
         Next
         txtcodigocliente.Text = Convert.ToString(lineas.Rows(0)("CODCLIE"))
         txtdescripcioncliente.Text = Convert.ToString(lineas.Rows(0)("CLIENTE"))

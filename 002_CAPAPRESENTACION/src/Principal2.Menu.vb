@@ -53,10 +53,14 @@ Partial Public Class Principal2
     End Sub
 
     ''' <summary>
-    ''' F3 Ventas.
+    ''' F3 Ventas: the transactions are loaded when they are the page shown.
     ''' </summary>
     Public Sub Menu_Opcion_3()
-        Seleccionar_Seccion(2, "VENTAS")
+        If Seleccionar_Seccion(2, "VENTAS") Then
+            If TabControl5.SelectedIndex = 0 Then
+                Venta_Transacciones()
+            End If
+        End If
     End Sub
 
     ''' <summary>
@@ -382,6 +386,17 @@ Partial Public Class Principal2
 
     Private Sub Panel40_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Panel40.Paint
 
+    End Sub
+
+    ''' <summary>
+    ''' Clientes > Creditos / Abonos: the account of the customer selected in the catalogue.
+    ''' </summary>
+    Private Sub Label222_Click(sender As System.Object, e As System.EventArgs) Handles Label222.Click
+        Mostrar_Cuenta_Cliente()
+    End Sub
+
+    Private Sub Panel69_Click(sender As System.Object, e As System.EventArgs) Handles Panel69.Click
+        Mostrar_Cuenta_Cliente()
     End Sub
 
     Private Sub TabPage8_Click(sender As System.Object, e As System.EventArgs) Handles TabPage8.Click

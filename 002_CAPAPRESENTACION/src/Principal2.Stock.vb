@@ -246,6 +246,78 @@ Partial Public Class Principal2
         Inventario_Caducidad()
     End Sub
 
+    ''' <summary>
+    ''' Inventario > Movimientos I.: selects TabPage11, moves the white indicator under
+    ''' "Movimientos I." and lists the movements.
+    ''' </summary>
+    Public Sub Invetarion_Opcion_2()
+        TabControl4.SelectedIndex = 1
+        Panel6.Visible = True
+        Panel29.Visible = False
+        Panel4.Visible = False
+        Panel77.Visible = False
+        Panel79.Visible = False
+        Panel35.Visible = False
+        Panel31.Visible = False
+        MostrarMovimientoInventario()
+    End Sub
+
+    ''' <summary>
+    ''' Inventario > I. Minimo: selects TabPage12, moves the white indicator under "I. Minimo" and
+    ''' loads it.
+    ''' </summary>
+    Public Sub Invetarion_Opcion_3()
+        TabControl4.SelectedIndex = 2
+        Panel4.Visible = True
+        Panel29.Visible = False
+        Panel6.Visible = False
+        Panel77.Visible = False
+        Panel79.Visible = False
+        Panel35.Visible = False
+        Panel31.Visible = False
+        Inventario_Minimo()
+    End Sub
+
+    ''' <summary>
+    ''' Inventario > Estadisticas: selects TabPage14, moves the white indicator under
+    ''' "Estadísticas" and fills it.
+    ''' </summary>
+    Public Sub Invetarion_Opcion_5()
+        TabControl4.SelectedIndex = 4
+        Panel31.Visible = True
+        Panel29.Visible = False
+        Panel6.Visible = False
+        Panel4.Visible = False
+        Panel77.Visible = False
+        Panel79.Visible = False
+        Panel35.Visible = False
+        Inventario_Estadisticas()
+    End Sub
+
+    Private Sub Label29_Click(sender As System.Object, e As System.EventArgs) Handles Label29.Click
+        Invetarion_Opcion_2()
+    End Sub
+
+    Private Sub Panel28_Click(sender As System.Object, e As System.EventArgs) Handles Panel28.Click
+        Invetarion_Opcion_2()
+    End Sub
+
+    Private Sub Label28_Click(sender As System.Object, e As System.EventArgs) Handles Label28.Click
+        Invetarion_Opcion_3()
+    End Sub
+
+    Private Sub Panel5_Click(sender As System.Object, e As System.EventArgs) Handles Panel5.Click
+        Invetarion_Opcion_3()
+    End Sub
+
+    Private Sub Label31_Click(sender As System.Object, e As System.EventArgs) Handles Label31.Click
+        Invetarion_Opcion_5()
+    End Sub
+
+    Private Sub Panel32_Click(sender As System.Object, e As System.EventArgs) Handles Panel32.Click
+        Invetarion_Opcion_5()
+    End Sub
+
     Private Sub Button20_Click(sender As System.Object, e As System.EventArgs) Handles Button20.Click
         Abrir_Movimiento_Inventario("O")
     End Sub
@@ -287,21 +359,21 @@ Partial Public Class Principal2
     End Sub
 
     Private Sub PictureBox19_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox19.Click
-        Dim filtro As String = InputBox("TIPO (ENTRADA, SALIDA, AJUSTE, TRASLADO, MERMA) O CLAVE DEL PRODUCTO :", "FILTRAR MOVIMIENTOS")
+        Dim filtro As String = InputBox("TIPO DE MOVIMIENTO O CLAVE :", "FILTRAR MOVIMIENTOS")
         If filtro.Trim <> "" Then
             Filtrar_Movimiento_Inventario(filtro)
         End If
     End Sub
 
     Private Sub PictureBox16_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox16.Click
-        Dim filtro As String = InputBox("CLAVE, DESCRIPCION, CATEGORIA O PROVEEDOR :", "FILTRAR INVENTARIO MINIMO")
+        Dim filtro As String = InputBox("PRODUCTO, CATEGORIA O PROVEEDOR :", "FILTRAR INVENTARIO MINIMO")
         If filtro.Trim <> "" Then
             Inventario_Minimo(filtro.Trim.ToUpper)
         End If
     End Sub
 
     Private Sub PictureBox61_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox61.Click
-        Dim filtro As String = InputBox("CLAVE, DESCRIPCION, CATEGORIA O PROVEEDOR :", "FILTRAR INVENTARIO MAXIMO")
+        Dim filtro As String = InputBox("PRODUCTO, CATEGORIA O PROVEEDOR :", "FILTRAR INVENTARIO MAXIMO")
         If filtro.Trim <> "" Then
             Inventario_Maximo(filtro.Trim.ToUpper)
         End If
@@ -345,6 +417,13 @@ Partial Public Class Principal2
 
     Private Sub Panel36_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Panel36.Paint
 
+    End Sub
+
+    ''' <summary>
+    ''' A filter of I. Caducidad chosen lists the page again with it.
+    ''' </summary>
+    Private Sub ComboBox4_SelectionChangeCommitted(sender As System.Object, e As System.EventArgs) Handles ComboBox4.SelectionChangeCommitted, ComboBox11.SelectionChangeCommitted, ComboBox6.SelectionChangeCommitted, ComboBox5.SelectionChangeCommitted
+        Inventario_Caducidad()
     End Sub
 
     Private Sub DataGridView4_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellContentClick

@@ -13,8 +13,11 @@ Public Class Promocion
         DataGridView1.DataSource = ListadoProductoPromTableAdapter.GetData(TextBox1.Text.Trim)
         ' CLAVE, DESCRIPCION, CATEGORIA, UNIDAD, EXISTEN and Precio1 are shown.
         DataGridView1.Columns(5).Visible = False
+        DataGridView1.Columns(5).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
         DataGridView1.Columns(6).Visible = False
+        DataGridView1.Columns(6).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
         DataGridView1.Columns(8).Visible = False
+        DataGridView1.Columns(8).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
     End Sub
 
     ''' <summary>

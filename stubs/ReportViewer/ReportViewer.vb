@@ -200,7 +200,7 @@ Namespace Microsoft.Reporting.WinForms
                     .RowHeadersVisible = False,
                     .Location = New Point(0, y),
                     .Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right}
-                grilla.Size = New Size(ancho, grilla.ColumnHeadersHeight + tabla.Rows.Count * grilla.RowTemplate.Height + 3)
+                grilla.Size = New Size(ancho, grilla.ColumnHeadersHeight + tabla.Rows.Count * grilla.RowTemplate.Height + 3 + SystemInformation.HorizontalScrollBarHeight)
                 grilla.DataSource = tabla
                 hoja.Controls.Add(grilla)
                 y += grilla.Height + 6

@@ -204,7 +204,7 @@ Public Class CajaTests
         Assert.Contains("CATEGORIA : GENERAL", detalle)
         Assert.Contains("EXISTENCIA : 6", detalle)
         Assert.Contains("PRECIO 1 : " & Texto(15D), detalle)
-        Assert.Contains("PRECIO 2 : " & Texto(13D), detalle)
+        Assert.Contains("PRECIO MENUDEO : " & Texto(13D), detalle)
         Assert.Equal("", p.Detalle_Producto(BaseDatos.CodigoUnico("X")))
     End Sub
 End Class

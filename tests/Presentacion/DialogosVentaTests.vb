@@ -75,8 +75,8 @@ Public Class DialogosVentaTests
         producto.datop6 = "PZA"
         producto.datop7 = 5D.ToString(c)
         producto.datop8 = 20D.ToString(c)
-        producto.datop11 = 18D.ToString(c)
-        producto.datop13 = 15.5D.ToString(c)
+        producto.datop9 = 18D.ToString(c)
+        producto.datop10 = 15.5D.ToString(c)
         producto.datop21 = "1"
         objnegocio.VEN_REGISTRO_PROD(producto)
         Dim entrada As New CAPA_ENTIDAD.Ventas

@@ -1,5 +1,7 @@
 Imports System.Data.SqlClient
+Imports System.Diagnostics
 Imports System.IO
+Imports System.Linq
 
 ''' <summary>
 ''' La base de datos de las pruebas, en el SQL Server de pruebas (stubs/SqlServer). Una vez por
@@ -80,6 +82,61 @@ Public Class BaseDatos
     ''' <summary>Un codigo que no se repite entre corridas, de largo total 10.</summary>
     Public Shared Function CodigoUnico(prefijo As String) As String
         Return (prefijo & Guid.NewGuid().ToString("N")).Substring(0, 10).ToUpperInvariant()
+    End Function
+
+    ''' <summary>La existencia del producto en todos los almacenes.</summary>
+    Public Shared Function Existencia(codigo As String) As Decimal
+        Return CDec(Consultar("SELECT ISNULL(SUM(Existen), 0) FROM STEXIS WHERE CodProd = @p0", codigo).Rows(0)(0))
+    End Function
+
+    ''' <summary>La existencia del producto en un almacen.</summary>
+    Public Shared Function Existencia(codigo As String, almacen As Integer) As Decimal
+        Return CDec(Consultar("SELECT ISNULL(SUM(Existen), 0) FROM STEXIS WHERE CodProd = @p0 AND CodUbic = @p1",
+                              codigo, almacen).Rows(0)(0))
+    End Function
+
+    ''' <summary>La fila de grid cuya celda columna (nombre o indice) vale valor, o -1.</summary>
+    Public Shared Function Fila(grid As Windows.Forms.DataGridView, columna As Object, valor As String) As Integer
+        For i As Integer = 0 To grid.RowCount - 1
+            If Convert.ToString(grid.Rows(i).Cells(columna).Value) = valor Then Return i
+        Next
+        Return -1
+    End Function
+
+    Private Const CarpetaPdf As String = "/var/spool/cups-pdf/ANONYMOUS"
+
+    ''' <summary>Los PDF que la impresora (stubs/cups-pdf.sh) ya dejo.</summary>
+    Public Shared Function Pdfs() As HashSet(Of String)
+        If Not Directory.Exists(CarpetaPdf) Then Return New HashSet(Of String)
+        Return New HashSet(Of String)(Directory.GetFiles(CarpetaPdf, "*.pdf"))
+    End Function
+
+    Private Shared Function Compacto(texto As String) As String
+        Return New String(texto.Where(Function(c) Not Char.IsWhiteSpace(c)).ToArray())
+    End Function
+
+    ''' <summary>
+    ''' Espera (hasta 30 s) un PDF que no estaba en antes cuyo texto, sin espacios ni saltos de linea
+    ''' (el reporte parte las lineas largas), lleve buscado; devuelve ese texto, o "" si no llega.
+    ''' Una fila impresa es "valor | valor | ...".
+    ''' </summary>
+    Public Shared Function Impreso(antes As HashSet(Of String), buscado As String) As String
+        buscado = Compacto(buscado)
+        Dim limite = Date.Now.AddSeconds(30)
+        Do
+            For Each archivo In Pdfs()
+                If antes.Contains(archivo) Then Continue For
+                Dim inicio As New ProcessStartInfo("pdftotext", """" & archivo & """ -") With {
+                    .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+                Using proceso = Process.Start(inicio)
+                    Dim texto = Compacto(proceso.StandardOutput.ReadToEnd())
+                    proceso.WaitForExit()
+                    If texto.Contains(buscado) Then Return texto
+                End Using
+            Next
+            Threading.Thread.Sleep(500)
+        Loop While Date.Now < limite
+        Return ""
     End Function
 End Class
 

@@ -83,10 +83,6 @@ Public Class BaseDatosTests
         Return objentidade.ValorSalida
     End Function
 
-    Private Shared Function Existencia(codigo As String) As Decimal
-        Return CDec(BaseDatos.Consultar("SELECT SUM(Existen) FROM STEXIS WHERE CodProd = @p0", codigo).Rows(0)(0))
-    End Function
-
     Private Shared Function NuevoCliente() As String
         Return CStr(BaseDatos.Consultar("INSERT INTO CLIENTE (Descrip, RFC, Maximo, EsCredito) VALUES (@p0, '-', 1000, '1'); " &
                                         "SELECT CONVERT(VARCHAR(15), SCOPE_IDENTITY())", "CLIENTE " & Guid.NewGuid().ToString("N")).Rows(0)(0))
@@ -110,8 +106,8 @@ Public Class BaseDatosTests
         Assert.Equal(30D, CDec(lineas.Rows(0)("TotPrecio")))
         Assert.Equal(p2, CStr(lineas.Rows(1)("CodItem")))
         Assert.Equal(3D, CDec(lineas.Rows(1)("Cantidad")))
-        Assert.Equal(8D, Existencia(p1))
-        Assert.Equal(17D, Existencia(p2))
+        Assert.Equal(8D, BaseDatos.Existencia(p1))
+        Assert.Equal(17D, BaseDatos.Existencia(p2))
     End Sub
 
     <Fact>

@@ -4,8 +4,6 @@
 ''' OpcionListadoProductoVenta 0 starts the list with that text; any other value with every product.
 ''' </summary>
 Public Class ListadoProductoVenta
-    Dim objnegocio As New CAPA_NEGOCIO.Ventas
-    Dim objentidade As New CAPA_ENTIDAD.Ventas
 
     Private Sub ListadoProductoVenta_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If OpcionListadoProductoVenta = 0 Then
@@ -22,10 +20,10 @@ Public Class ListadoProductoVenta
     ''' EXISTEN are shown.
     ''' </summary>
     Public Sub Listar_Productos()
-        objentidade.OpcionListado = 71
-        objentidade.dato1 = TextBox1.Text.Trim
-        objentidade.dato2 = Principal2.TxtCodubicacion.Text.Trim
-        DataGridView1.DataSource = objnegocio.VEN_LISTADO_3(objentidade)
+        Principal2.objentidade.OpcionListado = 71
+        Principal2.objentidade.dato1 = TextBox1.Text.Trim
+        Principal2.objentidade.dato2 = Principal2.TxtCodubicacion.Text.Trim
+        DataGridView1.DataSource = Principal2.objnegocio.VEN_LISTADO_3(Principal2.objentidade)
         For i As Integer = 0 To DataGridView1.ColumnCount - 1
             DataGridView1.Columns(i).Visible = (i <= 3 Or DataGridView1.Columns(i).Name = "Precio1" Or DataGridView1.Columns(i).Name = "EXISTEN")
         Next

@@ -139,13 +139,17 @@ Public Class MovimientoInventario
         Return ""
     End Function
 
-    Private Sub Calcular_Total()
+    ''' <summary>
+    ''' Shows the lines' total in Label8 and returns it.
+    ''' </summary>
+    Private Function Calcular_Total() As Decimal
         Dim total As Decimal
         For i As Integer = 0 To DataGridView2.RowCount - 1
             total = total + DataGridView2.Rows(i).Cells(4).Value
         Next
         Label8.Text = total.ToString("##,##0.00")
-    End Sub
+        Return total
+    End Function
 
     ''' <summary>
     ''' "" when the movement can be saved from the warehouse almacen (and, for a transfer, to
@@ -183,10 +187,7 @@ Public Class MovimientoInventario
         If Validar_Movimiento(almacen, almacen2) <> "" Then
             Return ""
         End If
-        Dim total As Decimal
-        For i As Integer = 0 To DataGridView2.RowCount - 1
-            total = total + DataGridView2.Rows(i).Cells(4).Value
-        Next
+        Dim total As Decimal = Calcular_Total()
         ' The station is kept in 10 characters.
         Dim estacion As String = Strings.Left(Principal2.Label22.Text, 10)
         ' The first call (EncabeDetalle 1) numbers the movement and writes its header; the others add

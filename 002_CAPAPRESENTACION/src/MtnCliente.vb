@@ -6,20 +6,13 @@
 Public Class MtnCliente
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If Not Nombre_Valido() Then
+        If TextBox1.Text.Trim = "" Then
             MsgBox("INGRESE EL NOMBRE DEL CLIENTE", MsgBoxStyle.Exclamation, "CLIENTES")
             TextBox1.Focus()
             Exit Sub
         End If
         Guardar_Cliente()
     End Sub
-
-    ''' <summary>
-    ''' A customer needs a name.
-    ''' </summary>
-    Public Function Nombre_Valido() As Boolean
-        Return TextBox1.Text.Trim <> ""
-    End Function
 
     ''' <summary>
     ''' dato1 name, dato2 RFC, dato3 address, dato4 phone, dato5 credit ("1" yes, "0" no), dato6

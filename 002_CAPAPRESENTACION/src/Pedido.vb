@@ -40,13 +40,17 @@ Public Class Pedido
         Calcular_Total()
     End Sub
 
-    Private Sub Calcular_Total()
+    ''' <summary>
+    ''' Shows the lines' total in Label8 and returns it.
+    ''' </summary>
+    Private Function Calcular_Total() As Decimal
         Dim total As Decimal
         For i As Integer = 0 To DataGridView2.RowCount - 1
             total = total + DataGridView2.Rows(i).Cells(4).Value
         Next
         Label8.Text = total.ToString("##,##0.00")
-    End Sub
+        Return total
+    End Function
 
     ''' <summary>
     ''' Saves the order to the given supplier, one VEN_GUARDADOP call per line, and leaves its
@@ -57,10 +61,7 @@ Public Class Pedido
         If DataGridView2.RowCount = 0 Then
             Return ""
         End If
-        Dim total As Decimal
-        For i As Integer = 0 To DataGridView2.RowCount - 1
-            total = total + DataGridView2.Rows(i).Cells(4).Value
-        Next
+        Dim total As Decimal = Calcular_Total()
         ' The first call (EncabeDetalle 1) numbers the order and writes its header; the others add
         ' their line to the last order of this station.
         For i As Integer = 0 To DataGridView2.RowCount - 1

@@ -33,10 +33,10 @@ Public Class PreciosVenta12
     End Sub
 
     ''' <summary>
-    ''' Puts price numero (1, 2 or 3) on the sale's current row: unit price (cell 5), total
-    ''' (cell 6) and price without tax (cell 7), as Principal2.Agregar_Producto_Venta computes
-    ''' them. The row's Tag, its list price, takes the chosen price, so a later quantity change
-    ''' keeps it. Then the totals are recomputed and the dialog closes.
+    ''' Puts price numero (1, 2 or 3) on the sale's current row as its unit price (cell 5);
+    ''' Principal2.Importe_Fila recomputes the row's total and price without tax. The row's Tag,
+    ''' its list price, takes the chosen price, so a later quantity change keeps it. Then the
+    ''' totals are recomputed and the dialog closes.
     ''' </summary>
     Public Sub Asignar_Precio(numero As Integer)
         Dim fila As DataGridViewRow = Principal2.txtsaldoDataGrid.CurrentRow
@@ -44,17 +44,9 @@ Public Class PreciosVenta12
             Exit Sub
         End If
         Dim precio As Decimal = precios(numero - 1)
-        Dim porcentaje As Decimal = 1
-        If IsNumeric(fila.Cells(18).Value) Then
-            porcentaje = fila.Cells(18).Value
-        End If
-        If porcentaje <= 0 Then
-            porcentaje = 1
-        End If
         fila.Tag = precio
         fila.Cells(5).Value = precio
-        fila.Cells(6).Value = Math.Round(fila.Cells(4).Value * precio, 2)
-        fila.Cells(7).Value = Math.Round(precio / porcentaje, 2)
+        Principal2.Importe_Fila(fila)
         Principal2.Calcular_Totales()
         Me.Close()
         Me.Dispose()

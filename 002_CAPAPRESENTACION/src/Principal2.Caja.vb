@@ -77,9 +77,9 @@ Partial Public Class Principal2
 
     ''' <summary>
     ''' Row total (cell 6) = quantity x unit price, and price without tax (cell 7) = unit price
-    ''' / Porcentaje (cell 18), as Agregar_Producto_Venta computes them.
+    ''' / Porcentaje (cell 18; 1 when it has none).
     ''' </summary>
-    Private Sub Importe_Fila(ByVal fila As DataGridViewRow)
+    Friend Sub Importe_Fila(ByVal fila As DataGridViewRow)
         Dim porcentaje As Decimal = 1
         If IsNumeric(fila.Cells(18).Value) AndAlso fila.Cells(18).Value > 0 Then
             porcentaje = fila.Cells(18).Value

@@ -76,14 +76,7 @@ Partial Public Class Principal2
     ''' lists it.
     ''' </summary>
     Public Sub Invetarion_Opcion_1()
-        TabControl4.SelectedIndex = 0
-        Panel29.Visible = True
-        Panel6.Visible = False
-        Panel4.Visible = False
-        Panel77.Visible = False
-        Panel79.Visible = False
-        Panel35.Visible = False
-        Panel31.Visible = False
+        Seleccionar_Pagina_Inventario(0)
         Mostrar_Productos()
     End Sub
 

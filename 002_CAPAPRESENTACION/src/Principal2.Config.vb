@@ -58,7 +58,7 @@ Partial Public Class Principal2
 
     ' ---------------------------------------------------------------------------------------
     ' General: the options of STGENERAL (VEN_LISTADOS 226, VEN_REGISTROS 220). Principal2_Load
-    ' reads them too (printers and theme by option 94, the rest through Cargar_Opciones).
+    ' reads them too, through Cargar_Opciones.
     ' ---------------------------------------------------------------------------------------
 
     ''' <summary>

@@ -161,14 +161,7 @@ Partial Public Class Principal2
     ''' Inventario > Kardex: selects TabPage41, moves the white indicator under "Kardex" and loads it.
     ''' </summary>
     Public Sub Invetarion_Opcion_7()
-        TabControl4.SelectedIndex = 6
-        Panel79.Visible = True
-        Panel29.Visible = False
-        Panel6.Visible = False
-        Panel4.Visible = False
-        Panel77.Visible = False
-        Panel35.Visible = False
-        Panel31.Visible = False
+        Seleccionar_Pagina_Inventario(6)
         MostrarKardexProducto()
     End Sub
 
@@ -361,20 +354,10 @@ Partial Public Class Principal2
         If Convert.ToString(fila.Cells(22).Value) <> "G" Then
             fila.Cells(5).Value = Precio_Por_Cantidad(fila, cantidad)
         End If
-        Dim porcentaje As Decimal = fila.Cells(18).Value
-        If porcentaje <= 0 Then
-            porcentaje = 1
-        End If
-        fila.Cells(6).Value = Math.Round(cantidad * fila.Cells(5).Value, 2)
-        fila.Cells(7).Value = Math.Round(fila.Cells(5).Value / porcentaje, 2)
+        Importe_Fila(fila)
         fila.Cells(13).Value = Math.Round(cantidad * p("CostAct"), 2)
         txtsaldoDataGrid.CurrentCell = fila.Cells(1)
-        If imagen Is Nothing Then
-            PictureBox26.Visible = False
-        Else
-            PictureBox26.Image = imagen
-            PictureBox26.Visible = True
-        End If
+        Mostrar_Imagen_Fila(fila)
         Calcular_Totales()
         TxtCodigoBarra.Text = ""
         TxtCodigoBarra.Focus()

@@ -208,14 +208,23 @@ Partial Public Class Principal2
     End Sub
 
     ''' <summary>
+    ''' Selects page indice of TabControl3 (the Clientes strip) and shows only its white indicator:
+    ''' 0 Catalogo (Panel7), 1 Historial Detalle (Panel9), 2 Movimientos por Ranking (Panel39),
+    ''' 3 Creditos / Abonos (Panel68).
+    ''' </summary>
+    Private Sub Seleccionar_Pagina_Clientes(ByVal indice As Integer)
+        TabControl3.SelectedIndex = indice
+        Panel7.Visible = (indice = 0)
+        Panel9.Visible = (indice = 1)
+        Panel39.Visible = (indice = 2)
+        Panel68.Visible = (indice = 3)
+    End Sub
+
+    ''' <summary>
     ''' Clientes > Catálogo: selects TabPage8, moves the white indicator under it and loads it.
     ''' </summary>
     Public Sub Clientes_Opcion_1()
-        TabControl3.SelectedIndex = 0
-        Panel7.Visible = True
-        Panel9.Visible = False
-        Panel39.Visible = False
-        Panel68.Visible = False
+        Seleccionar_Pagina_Clientes(0)
         Mostrar_Clientes()
     End Sub
 
@@ -223,22 +232,14 @@ Partial Public Class Principal2
     ''' Clientes > Historial Detalle: TabPage17, loaded by its own customer box and dates.
     ''' </summary>
     Public Sub Clientes_Opcion_2()
-        TabControl3.SelectedIndex = 1
-        Panel7.Visible = False
-        Panel9.Visible = True
-        Panel39.Visible = False
-        Panel68.Visible = False
+        Seleccionar_Pagina_Clientes(1)
     End Sub
 
     ''' <summary>
     ''' Clientes > Movimientos por Ranking: TabPage18, loaded for its period.
     ''' </summary>
     Public Sub Clientes_Opcion_3()
-        TabControl3.SelectedIndex = 2
-        Panel7.Visible = False
-        Panel9.Visible = False
-        Panel39.Visible = True
-        Panel68.Visible = False
+        Seleccionar_Pagina_Clientes(2)
         Cliente_Ranking_Ventas()
     End Sub
 
@@ -280,11 +281,7 @@ Partial Public Class Principal2
         Label227.Text = CDbl(fila.Cells(5).Value).ToString("##,##0.00")
         Label224.Text = CDbl(fila.Cells(6).Value).ToString("##,##0.00")
         Label229.Text = CDbl(fila.Cells(7).Value).ToString("##,##0.00")
-        TabControl3.SelectedIndex = 3
-        Panel7.Visible = False
-        Panel9.Visible = False
-        Panel39.Visible = False
-        Panel68.Visible = True
+        Seleccionar_Pagina_Clientes(3)
 
         objentidade.OpcionListado = 141
         objentidade.Buscar = Label232.Text

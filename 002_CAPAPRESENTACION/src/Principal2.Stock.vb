@@ -215,18 +215,27 @@ Partial Public Class Principal2
     End Sub
 
     ''' <summary>
+    ''' Selects page indice of TabControl4 (the Inventario strip) and shows only its white indicator:
+    ''' 0 Catalogo (Panel29), 1 Movimientos I. (Panel6), 2 I. Minimo (Panel4), 3 I. Caducidad
+    ''' (Panel35), 4 Estadisticas (Panel31), 5 I. Maximo (Panel77), 6 Kardex (Panel79).
+    ''' </summary>
+    Private Sub Seleccionar_Pagina_Inventario(ByVal indice As Integer)
+        TabControl4.SelectedIndex = indice
+        Panel29.Visible = (indice = 0)
+        Panel6.Visible = (indice = 1)
+        Panel4.Visible = (indice = 2)
+        Panel35.Visible = (indice = 3)
+        Panel31.Visible = (indice = 4)
+        Panel77.Visible = (indice = 5)
+        Panel79.Visible = (indice = 6)
+    End Sub
+
+    ''' <summary>
     ''' Inventario > I. Maximo: selects TabPage40, moves the white indicator under "I. Maximo" and
     ''' loads it.
     ''' </summary>
     Public Sub Invetarion_Opcion_6()
-        TabControl4.SelectedIndex = 5
-        Panel77.Visible = True
-        Panel29.Visible = False
-        Panel6.Visible = False
-        Panel4.Visible = False
-        Panel79.Visible = False
-        Panel35.Visible = False
-        Panel31.Visible = False
+        Seleccionar_Pagina_Inventario(5)
         Inventario_Maximo()
     End Sub
 
@@ -235,14 +244,7 @@ Partial Public Class Principal2
     ''' "I. Caducidad" and loads it.
     ''' </summary>
     Public Sub Invetarion_Opcion_4()
-        TabControl4.SelectedIndex = 3
-        Panel35.Visible = True
-        Panel29.Visible = False
-        Panel6.Visible = False
-        Panel4.Visible = False
-        Panel77.Visible = False
-        Panel79.Visible = False
-        Panel31.Visible = False
+        Seleccionar_Pagina_Inventario(3)
         Inventario_Caducidad()
     End Sub
 
@@ -251,14 +253,7 @@ Partial Public Class Principal2
     ''' "Movimientos I." and lists the movements.
     ''' </summary>
     Public Sub Invetarion_Opcion_2()
-        TabControl4.SelectedIndex = 1
-        Panel6.Visible = True
-        Panel29.Visible = False
-        Panel4.Visible = False
-        Panel77.Visible = False
-        Panel79.Visible = False
-        Panel35.Visible = False
-        Panel31.Visible = False
+        Seleccionar_Pagina_Inventario(1)
         MostrarMovimientoInventario()
     End Sub
 
@@ -267,14 +262,7 @@ Partial Public Class Principal2
     ''' loads it.
     ''' </summary>
     Public Sub Invetarion_Opcion_3()
-        TabControl4.SelectedIndex = 2
-        Panel4.Visible = True
-        Panel29.Visible = False
-        Panel6.Visible = False
-        Panel77.Visible = False
-        Panel79.Visible = False
-        Panel35.Visible = False
-        Panel31.Visible = False
+        Seleccionar_Pagina_Inventario(2)
         Inventario_Minimo()
     End Sub
 
@@ -283,14 +271,7 @@ Partial Public Class Principal2
     ''' "Estadísticas" and fills it.
     ''' </summary>
     Public Sub Invetarion_Opcion_5()
-        TabControl4.SelectedIndex = 4
-        Panel31.Visible = True
-        Panel29.Visible = False
-        Panel6.Visible = False
-        Panel4.Visible = False
-        Panel77.Visible = False
-        Panel79.Visible = False
-        Panel35.Visible = False
+        Seleccionar_Pagina_Inventario(4)
         Inventario_Estadisticas()
     End Sub
 

@@ -77,13 +77,6 @@ Public Class DialogosOtrosTests
         objnegocio.GUARDAD_VENTA(venta)
     End Sub
 
-    Private Shared Function Fila(grid As DataGridView, columna As String, valor As String) As Integer
-        For i As Integer = 0 To grid.RowCount - 1
-            If Convert.ToString(grid.Rows(i).Cells(columna).Value) = valor Then Return i
-        Next
-        Return -1
-    End Function
-
     ' El producto buscado y elegido en la lista pasa al filtro del Kardex, que solo muestra sus
     ' movimientos.
     <Fact>
@@ -97,7 +90,7 @@ Public Class DialogosOtrosTests
         Dim dialogo = CAPA_PRESENTACION.My.MyProject.Forms.ListadoProductoVentaI
         dialogo.TextBox1.Text = codigo
         dialogo.Listar_Productos()
-        Dim i = Fila(dialogo.DataGridView1, "CLAVE", codigo)
+        Dim i = BaseDatos.Fila(dialogo.DataGridView1, "CLAVE", codigo)
         Assert.True(i >= 0)
         dialogo.Seleccionar_Producto(i)
 
@@ -125,7 +118,7 @@ Public Class DialogosOtrosTests
         Dim dialogo = CAPA_PRESENTACION.My.MyProject.Forms.FiltrarBsuquedaProdVU
         dialogo.TextBox1.Text = codigo
         dialogo.Listar_Productos()
-        Dim i = Fila(dialogo.DataGridView1, "CLAVE", codigo)
+        Dim i = BaseDatos.Fila(dialogo.DataGridView1, "CLAVE", codigo)
         Assert.True(i >= 0)
         dialogo.Seleccionar_Producto(i)
 
@@ -174,7 +167,7 @@ Public Class DialogosOtrosTests
         For Each codigo In {uno, dos}
             dialogo.TextBox1.Text = codigo
             dialogo.Listar_Productos()
-            dialogo.Agregar_Linea(Fila(dialogo.DataGridView1, "CLAVE", codigo), If(codigo = uno, 5, 3), If(codigo = uno, 8, 12))
+            dialogo.Agregar_Linea(BaseDatos.Fila(dialogo.DataGridView1, "CLAVE", codigo), If(codigo = uno, 5, 3), If(codigo = uno, 8, 12))
         Next
         Assert.Equal("76.00", dialogo.Label8.Text)
         Dim numero = dialogo.Guardar_Pedido("0")
@@ -208,7 +201,7 @@ Public Class DialogosOtrosTests
         Dim dialogo = CAPA_PRESENTACION.My.MyProject.Forms.Promocion
         dialogo.TextBox1.Text = codigo
         dialogo.Listar_Productos()
-        Dim i = Fila(dialogo.DataGridView1, "CLAVE", codigo)
+        Dim i = BaseDatos.Fila(dialogo.DataGridView1, "CLAVE", codigo)
         Assert.True(i >= 0)
 
         dialogo.Guardar_Promocion(i, 17.5D)

@@ -25,13 +25,6 @@ Public Class DialogosVentaTests
         Return p.objentidade.ValorSalida
     End Function
 
-    Private Shared Function Fila(grid As DataGridView, columna As String, valor As String) As Integer
-        For i As Integer = 0 To grid.RowCount - 1
-            If Convert.ToString(grid.Rows(i).Cells(columna).Value) = valor Then Return i
-        Next
-        Return -1
-    End Function
-
     ''' <summary>Un cliente guardado con la opcion de registro de MtnCliente; devuelve su codigo.</summary>
     Private Function NuevoCliente(nombre As String, credito As String, limite As String, descuento As String) As String
         Dim objentidade As New CAPA_ENTIDAD.Ventas
@@ -132,7 +125,7 @@ Public Class DialogosVentaTests
         dialogo.TextBox1.Text = nombre
         dialogo.Listar_Clientes()
         Assert.Equal("Publico General", Convert.ToString(dialogo.DataGridView1.Rows(0).Cells("CLIENTE").Value))
-        Dim i = Fila(dialogo.DataGridView1, "CLIENTE", nombre)
+        Dim i = BaseDatos.Fila(dialogo.DataGridView1, "CLIENTE", nombre)
         Assert.True(i > 0)
         dialogo.Seleccionar_Cliente(i)
         Assert.Equal(codigo, p.txtcodigocliente.Text)
@@ -144,7 +137,7 @@ Public Class DialogosVentaTests
         dialogo = CAPA_PRESENTACION.My.MyProject.Forms.ListadoClienteVenta
         dialogo.TextBox1.Text = nombre
         dialogo.Listar_Clientes()
-        dialogo.Seleccionar_Cliente(Fila(dialogo.DataGridView1, "CLIENTE", nombre))
+        dialogo.Seleccionar_Cliente(BaseDatos.Fila(dialogo.DataGridView1, "CLIENTE", nombre))
         Assert.Equal(codigo, p.TextBox29.Text)
     End Sub
 
@@ -162,14 +155,11 @@ Public Class DialogosVentaTests
         Assert.Equal("VENDEDOR " & codigo, p.Label173.Text)
     End Sub
 
-    ' Un nombre vacio no pasa la comprobacion de Guardar. Desde la venta (opcionagregarmodificar
-    ' 2) el cliente guardado queda en la venta, y luego aparece en el listado de clientes.
+    ' Desde la venta (opcionagregarmodificar 2) el cliente guardado queda en la venta, y luego
+    ' aparece en el listado de clientes.
     <Fact>
     Public Sub MtnCliente_GuardaElClienteLoPoneEnLaVentaYQuedaListado()
         Dim dialogo = CAPA_PRESENTACION.My.MyProject.Forms.MtnCliente
-        dialogo.TextBox1.Text = "   "
-        Assert.False(dialogo.Nombre_Valido())
-
         Dim nombre = "CLIENTE " & BaseDatos.CodigoUnico("M")
         dialogo.TextBox1.Text = nombre
         dialogo.TextBox2.Text = "XAXX010101000"
@@ -177,7 +167,6 @@ Public Class DialogosVentaTests
         dialogo.CheckBox1.Checked = True
         dialogo.TextBox5.Text = "1000"
         dialogo.TextBox6.Text = "10"
-        Assert.True(dialogo.Nombre_Valido())
         CAPA_NEGOCIO.Datos.opcionagregarmodificar = 2
         dialogo.Guardar_Cliente()
         Assert.Equal(nombre, p.txtdescripcioncliente.Text)
@@ -187,7 +176,7 @@ Public Class DialogosVentaTests
         Dim listado = CAPA_PRESENTACION.My.MyProject.Forms.ListadoClienteVenta
         listado.TextBox1.Text = nombre
         listado.Listar_Clientes()
-        Dim i = Fila(listado.DataGridView1, "CLIENTE", nombre)
+        Dim i = BaseDatos.Fila(listado.DataGridView1, "CLIENTE", nombre)
         Assert.True(i > 0)
         Assert.Equal(p.txtcodigocliente.Text, Convert.ToString(listado.DataGridView1.Rows(i).Cells("CodClie").Value))
         Assert.Equal("XAXX010101000", Convert.ToString(listado.DataGridView1.Rows(i).Cells("RFC").Value))

@@ -12,7 +12,6 @@ Imports System.Windows.Forms
 ''' </summary>
 <Collection("BaseDatos")>
 Public Class DocumentosTests
-    Private Const CarpetaPdf As String = "/var/spool/cups-pdf/ANONYMOUS"
     Private ReadOnly objnegocio As New CAPA_NEGOCIO.Ventas
     Private ReadOnly p As CAPA_PRESENTACION.Principal2
 
@@ -76,54 +75,16 @@ Public Class DocumentosTests
         Return fila
     End Function
 
-    Private Shared Function Existencia(codigo As String) As Decimal
-        Return CDec(BaseDatos.Consultar("SELECT ISNULL(SUM(Existen), 0) FROM STEXIS WHERE CodProd = @p0", codigo).Rows(0)(0))
-    End Function
-
     Private Shared Function Documento(tipo As String, numero As String) As DataRow
         Dim t = BaseDatos.Consultar("SELECT * FROM STFACT WHERE TipoFac = @p0 AND NumeroD = @p1", tipo, numero)
         Return If(t.Rows.Count = 0, Nothing, t.Rows(0))
-    End Function
-
-    Private Shared Function Pdfs() As HashSet(Of String)
-        If Not Directory.Exists(CarpetaPdf) Then Return New HashSet(Of String)
-        Return New HashSet(Of String)(Directory.GetFiles(CarpetaPdf, "*.pdf"))
-    End Function
-
-    Private Shared Function Compacto(texto As String) As String
-        Return New String(texto.Where(Function(c) Not Char.IsWhiteSpace(c)).ToArray())
-    End Function
-
-    ''' <summary>
-    ''' Espera (hasta 30 s) un PDF que no estaba en antes cuyo texto, sin espacios ni saltos de linea
-    ''' (el reporte parte las lineas largas), lleve buscado; devuelve ese texto, o "" si no llega.
-    ''' Una fila impresa es "valor | valor | ...": la de una linea de venta empieza por
-    ''' TipoFac | NumeroD | NroLinea | CodItem.
-    ''' </summary>
-    Private Shared Function Impreso(antes As HashSet(Of String), buscado As String) As String
-        buscado = Compacto(buscado)
-        Dim limite = Date.Now.AddSeconds(30)
-        Do
-            For Each archivo In Pdfs()
-                If antes.Contains(archivo) Then Continue For
-                Dim inicio As New ProcessStartInfo("pdftotext", """" & archivo & """ -") With {
-                    .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
-                Using proceso = Process.Start(inicio)
-                    Dim texto = Compacto(proceso.StandardOutput.ReadToEnd())
-                    proceso.WaitForExit()
-                    If texto.Contains(buscado) Then Return texto
-                End Using
-            Next
-            Threading.Thread.Sleep(500)
-        Loop While Date.Now < limite
-        Return ""
     End Function
 
     <Fact>
     Public Sub Cobrar_EnEfectivo_GuardaLaVentaBajaLaExistenciaEImprimeElTicket()
         Dim codigo = NuevoProducto(15D, 10D)
         Vender(codigo, 2)
-        Dim antes = Pdfs()
+        Dim antes = BaseDatos.Pdfs()
 
         Assert.Equal("", p.Cobrar_Venta(50D, 0D, 0D))
 
@@ -140,9 +101,9 @@ Public Class DocumentosTests
         Assert.Equal(1, lineas.Rows.Count)
         Assert.Equal(codigo, CStr(lineas.Rows(0)("CodItem")))
         Assert.Equal(2D, CDec(lineas.Rows(0)("Cantidad")))
-        Assert.Equal(8D, Existencia(codigo))
+        Assert.Equal(8D, BaseDatos.Existencia(codigo))
         Assert.Equal(0, p.txtsaldoDataGrid.RowCount)
-        Assert.NotEqual("", Impreso(antes, "A | " & numero & " | 1 | " & codigo & " | PRODUCTO " & codigo & " |"))
+        Assert.NotEqual("", BaseDatos.Impreso(antes, "A | " & numero & " | 1 | " & codigo & " | PRODUCTO " & codigo & " |"))
     End Sub
 
     <Fact>
@@ -155,7 +116,7 @@ Public Class DocumentosTests
 
         Assert.Equal(ventas, BaseDatos.Consultar("SELECT COUNT(*) FROM STFACT WHERE TipoFac = 'A'").Rows(0)(0))
         Assert.Equal(1, p.txtsaldoDataGrid.RowCount)
-        Assert.Equal(10D, Existencia(codigo))
+        Assert.Equal(10D, BaseDatos.Existencia(codigo))
     End Sub
 
     <Fact>
@@ -187,15 +148,15 @@ Public Class DocumentosTests
     Public Sub Cotizacion_SeGuardaSinMoverExistenciaYSeImprimeComoF()
         Dim codigo = NuevoProducto(15D, 10D)
         Vender(codigo, 3)
-        Dim antes = Pdfs()
+        Dim antes = BaseDatos.Pdfs()
 
         Assert.Equal("", p.Guardar_Cotizacion())
 
         Dim numero = CAPA_NEGOCIO.Datos.numerodedocumento
         Assert.Equal(45D, CDec(Documento("F", numero)("MtoTotal")))
-        Assert.Equal(10D, Existencia(codigo))
+        Assert.Equal(10D, BaseDatos.Existencia(codigo))
         Assert.Equal(0, p.txtsaldoDataGrid.RowCount)
-        Assert.NotEqual("", Impreso(antes, "F | " & numero & " | 1 | " & codigo & " | PRODUCTO " & codigo & " |"))
+        Assert.NotEqual("", BaseDatos.Impreso(antes, "F | " & numero & " | 1 | " & codigo & " | PRODUCTO " & codigo & " |"))
     End Sub
 
     <Fact>
@@ -213,16 +174,16 @@ Public Class DocumentosTests
         Assert.Equal(3D, CDec(fila.Cells(24).Value))
         Assert.NotEqual("", p.Cambiar_Cantidad(fila, "4"))
         Assert.Equal("", p.Cambiar_Cantidad(fila, "2"))
-        Dim antes = Pdfs()
+        Dim antes = BaseDatos.Pdfs()
         Assert.Equal("", p.Guardar_Devolucion())
 
         Dim devolucion = CAPA_NEGOCIO.Datos.numerodedocumento
         Dim b = Documento("B", devolucion)
         Assert.Equal(venta, CStr(b("ONumero")))
         Assert.Equal(30D, CDec(b("MtoTotal")))
-        Assert.Equal(9D, Existencia(codigo))
+        Assert.Equal(9D, BaseDatos.Existencia(codigo))
         Assert.False(p.Es_Devolucion())
-        Assert.NotEqual("", Impreso(antes, "B | " & devolucion & " | 1 | " & codigo & " | PRODUCTO " & codigo & " |"))
+        Assert.NotEqual("", BaseDatos.Impreso(antes, "B | " & devolucion & " | 1 | " & codigo & " | PRODUCTO " & codigo & " |"))
         ' Del ticket queda 1 por devolver.
         Assert.Equal("", p.Cargar_Devolucion(venta))
         Assert.Equal(1D, CDec(p.txtsaldoDataGrid.Rows(0).Cells(4).Value))
@@ -238,7 +199,7 @@ Public Class DocumentosTests
         Dim espera = p.NumeroDE
         Assert.Equal(0, p.txtsaldoDataGrid.RowCount)
         Assert.Equal(30D, CDec(Documento("E", espera)("MtoTotal")))
-        Assert.Equal(10D, Existencia(codigo))
+        Assert.Equal(10D, BaseDatos.Existencia(codigo))
 
         ' Con la venta vacia, la lista de tickets en espera lo trae de vuelta.
         Dim lista As New CAPA_PRESENTACION.ListadoDocumentoVenta
@@ -261,7 +222,7 @@ Public Class DocumentosTests
         Vender(codigo, 1)
         Assert.Equal("", p.Cobrar_Venta(15D, 0D, 0D))
         Dim numero = CAPA_NEGOCIO.Datos.numerodedocumento
-        Dim antes = Pdfs()
+        Dim antes = BaseDatos.Pdfs()
 
         Dim lista As New CAPA_PRESENTACION.ListadoDocumentoVenta
         lista.OpcionDocumento = 0
@@ -270,7 +231,7 @@ Public Class DocumentosTests
             Function(r) CStr(r.Cells("DOCUMENTO").Value) = numero And CStr(r.Cells("TipoFac").Value) = "A")
         lista.Seleccionar_Documento(fila.Index)
 
-        Assert.NotEqual("", Impreso(antes, "A | " & numero & " | 1 | " & codigo & " | PRODUCTO " & codigo & " |"))
+        Assert.NotEqual("", BaseDatos.Impreso(antes, "A | " & numero & " | 1 | " & codigo & " | PRODUCTO " & codigo & " |"))
     End Sub
 
     <Fact>
@@ -288,7 +249,7 @@ Public Class DocumentosTests
         Assert.Equal("", p.Movimiento_Efectivo(1, "100", "fondo de caja"))
         Assert.Equal("", p.Movimiento_Efectivo(-1, "40", "pago a proveedor"))
         Assert.Equal("INGRESE EL MOTIVO", p.Movimiento_Efectivo(-1, "5", ""))
-        Dim antes = Pdfs()
+        Dim antes = BaseDatos.Pdfs()
 
         p.Cerrar_Caja()
 
@@ -305,7 +266,7 @@ Public Class DocumentosTests
         Assert.Equal(CDec(t("CancelEA")) + 30D - 15D + 100D - 40D, CDec(t("TotalCaja")))
         Assert.Equal(turno.ToString(), CAPA_NEGOCIO.Datos.reportenumerodeturno)
         Assert.Equal("ADMIN", CAPA_NEGOCIO.Datos.reportecodigousuario)
-        Assert.NotEqual("", Impreso(antes, turno & " | " & CStr(t("CodEsta")) & " | ADMIN |"))
+        Assert.NotEqual("", BaseDatos.Impreso(antes, turno & " | " & CStr(t("CodEsta")) & " | ADMIN |"))
         ' El siguiente ingreso abre un turno nuevo.
         Assert.True(CAPA_PRESENTACION.My.MyProject.Forms.Login2.Ingresar("ADMIN", "admin"))
         Assert.NotEqual(turno, CInt(p.txtturnocodigo.Text))

@@ -55,11 +55,6 @@ Public Class StockTests
         Return codigo
     End Function
 
-    Private Shared Function Existencia(codigo As String, almacen As Integer) As Decimal
-        Return CDec(BaseDatos.Consultar("SELECT ISNULL(SUM(Existen), 0) FROM STEXIS WHERE CodProd = @p0 AND CodUbic = @p1",
-                                        codigo, almacen).Rows(0)(0))
-    End Function
-
     ''' <summary>La forma lista para el tipo, con solo el producto codigo en su lista.</summary>
     Private Sub Preparar(tipo As String, codigo As String)
         f.Preparar(tipo)
@@ -72,37 +67,19 @@ Public Class StockTests
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(0).Value)).ToList()
     End Function
 
-    ''' <summary>Espera (hasta 30 s) un PDF nuevo de la impresora que contenga texto.</summary>
-    Private Shared Function Impreso(antes As String(), texto As String) As Boolean
-        Dim carpeta = "/var/spool/cups-pdf/ANONYMOUS"
-        Dim limite = Date.Now.AddSeconds(30)
-        Do
-            For Each archivo In Directory.GetFiles(carpeta, "*.pdf").Except(antes)
-                Dim info As New ProcessStartInfo("pdftotext", """" & archivo & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-                Using proceso = Process.Start(info)
-                    Dim salida = proceso.StandardOutput.ReadToEnd()
-                    proceso.WaitForExit()
-                    If String.Concat(salida.Where(Function(c) Not Char.IsWhiteSpace(c))).Contains(texto) Then Return True
-                End Using
-            Next
-            Threading.Thread.Sleep(1000)
-        Loop While Date.Now < limite
-        Return False
-    End Function
-
     <Fact>
     Public Sub Entrada_SubeLaExistenciaSeListaEImprimeSuDocumento()
         Dim codigo = NuevoProducto(0)
-        Dim antes = Directory.GetFiles("/var/spool/cups-pdf/ANONYMOUS", "*.pdf")
+        Dim antes = BaseDatos.Pdfs()
         Preparar("O", codigo)
         p.DateTimePicker1.Value = Date.Today
         p.DateTimePicker2.Value = Date.Today
         Assert.Equal("", f.Agregar_Linea(0, 5D, 4.5D, Date.Today, ""))
         Dim numero = f.Guardar_Movimiento(f.Almacen(), "")
         Assert.NotEqual("", numero)
-        Assert.Equal(5D, Existencia(codigo, 1))
+        Assert.Equal(5D, BaseDatos.Existencia(codigo, 1))
         Assert.Contains(codigo, p.DataGridView6.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(1).Value)))
-        Assert.True(Impreso(antes, codigo))
+        Assert.NotEqual("", BaseDatos.Impreso(antes, codigo))
     End Sub
 
     <Fact>
@@ -117,7 +94,7 @@ Public Class StockTests
         objnegocio.GUARDADO_INVENTARIO(otra)
         Assert.NotEqual("", f.Validar_Movimiento("1", ""))
         Assert.Equal("", f.Guardar_Movimiento("1", ""))
-        Assert.Equal(2D, Existencia(codigo, 1))
+        Assert.Equal(2D, BaseDatos.Existencia(codigo, 1))
     End Sub
 
     <Fact>
@@ -126,7 +103,7 @@ Public Class StockTests
         Preparar("Q", codigo)
         Assert.Equal("", f.Agregar_Linea(0, 7D, 4D, Date.Today, ""))
         Assert.NotEqual("", f.Guardar_Movimiento("1", ""))
-        Assert.Equal(7D, Existencia(codigo, 1))
+        Assert.Equal(7D, BaseDatos.Existencia(codigo, 1))
         Dim linea = BaseDatos.Consultar("SELECT Cantidad, Signo FROM STITEMOPI WHERE TipoOpI = 'Q' AND CodItem = @p0", codigo).Rows(0)
         Assert.Equal(3D, CDec(linea(0)))
         Assert.Equal(-1, CInt(linea(1)))
@@ -134,7 +111,7 @@ Public Class StockTests
         Preparar("M", codigo)
         Assert.Equal("", f.Agregar_Linea(0, 2D, 4D, Date.Today, ""))
         Assert.NotEqual("", f.Guardar_Movimiento("1", ""))
-        Assert.Equal(5D, Existencia(codigo, 1))
+        Assert.Equal(5D, BaseDatos.Existencia(codigo, 1))
     End Sub
 
     <Fact>
@@ -149,8 +126,8 @@ Public Class StockTests
         Assert.Equal("", f.Agregar_Linea(0, 3D, 4D, Date.Today, ""))
         Assert.NotEqual("", f.Validar_Movimiento("1", "1"))
         Assert.NotEqual("", f.Guardar_Movimiento("1", destino))
-        Assert.Equal(5D, Existencia(codigo, 1))
-        Assert.Equal(3D, Existencia(codigo, CInt(destino)))
+        Assert.Equal(5D, BaseDatos.Existencia(codigo, 1))
+        Assert.Equal(3D, BaseDatos.Existencia(codigo, CInt(destino)))
     End Sub
 
     <Fact>

@@ -72,13 +72,6 @@ Public Class VentasTests
         Return Decimal.Parse(etiqueta.Text)
     End Function
 
-    Private Shared Function Fila(grid As DataGridView, columna As Integer, valor As String) As Integer
-        For i As Integer = 0 To grid.RowCount - 1
-            If Convert.ToString(grid.Rows(i).Cells(columna).Value) = valor Then Return i
-        Next
-        Return -1
-    End Function
-
     <Fact>
     Public Sub Paginas_ListanLaVentaDelPeriodoConSusTotales()
         p.Ventas_Opcion_1()
@@ -97,7 +90,7 @@ Public Class VentasTests
         Assert.Equal(0, p.TabControl5.SelectedIndex)
         Assert.True(p.Panel43.Visible)
         Assert.False(p.Panel41.Visible)
-        Assert.True(Fila(p.DataGridView9, 2, numero) >= 0)
+        Assert.True(BaseDatos.Fila(p.DataGridView9, 2, numero) >= 0)
         Assert.Equal(total + 30D, Importe(p.Label204))
         Assert.Equal(efectivo + 30D, Importe(p.Label197))
 
@@ -105,7 +98,7 @@ Public Class VentasTests
         Assert.Equal(1, p.TabControl5.SelectedIndex)
         Assert.True(p.Panel41.Visible)
         Assert.False(p.Panel43.Visible)
-        Assert.True(Fila(p.DataGridView10, 4, codigo) >= 0)
+        Assert.True(BaseDatos.Fila(p.DataGridView10, 4, codigo) >= 0)
         Assert.Equal(precios + 30D, Importe(p.Label99))
 
         p.Ventas_Opcion_3()
@@ -117,7 +110,7 @@ Public Class VentasTests
         p.Ventas_Opcion_4()
         Assert.Equal(3, p.TabControl5.SelectedIndex)
         Assert.True(p.Panel11.Visible)
-        Dim i = Fila(p.DataGridView16, 1, codigo)
+        Dim i = BaseDatos.Fila(p.DataGridView16, 1, codigo)
         Assert.True(i >= 0)
         Assert.Equal(22D, CDec(p.DataGridView16.Rows(i).Cells(10).Value))
         Assert.Equal(utilidadProductos + 22D, Importe(p.Label129))
@@ -133,8 +126,8 @@ Public Class VentasTests
         p.ComboBox7.SelectedIndex = -1
         p.ComboBox7.SelectedIndex = p.ComboBox7.Items.IndexOf("TARJETA")
 
-        Assert.True(Fila(p.DataGridView9, 2, conTarjeta) >= 0)
-        Assert.Equal(-1, Fila(p.DataGridView9, 2, enEfectivo))
+        Assert.True(BaseDatos.Fila(p.DataGridView9, 2, conTarjeta) >= 0)
+        Assert.Equal(-1, BaseDatos.Fila(p.DataGridView9, 2, enEfectivo))
         Assert.True(p.Label108.Visible)
         Assert.Contains("TARJETA", p.Label108.Text)
         For j As Integer = 0 To p.DataGridView9.RowCount - 1
@@ -143,8 +136,8 @@ Public Class VentasTests
 
         p.ComboBox7.SelectedIndex = p.ComboBox7.Items.IndexOf("Todos los Tipos")
 
-        Assert.True(Fila(p.DataGridView9, 2, conTarjeta) >= 0)
-        Assert.True(Fila(p.DataGridView9, 2, enEfectivo) >= 0)
+        Assert.True(BaseDatos.Fila(p.DataGridView9, 2, conTarjeta) >= 0)
+        Assert.True(BaseDatos.Fila(p.DataGridView9, 2, enEfectivo) >= 0)
         Assert.False(p.Label108.Visible)
     End Sub
 
@@ -159,7 +152,7 @@ Public Class VentasTests
         p.Utilidad_Detalle(i)
 
         Assert.Equal(Date.Today, p.CapturaPeriodoUtilidad.Date)
-        Dim j = Fila(p.DataGridView19, 2, numero)
+        Dim j = BaseDatos.Fila(p.DataGridView19, 2, numero)
         Assert.True(j >= 0)
         Assert.Equal(8D, CDec(p.DataGridView19.Rows(j).Cells(4).Value))
         Assert.Equal(30D, CDec(p.DataGridView19.Rows(j).Cells(5).Value))
@@ -179,8 +172,8 @@ Public Class VentasTests
         p.TextBox2.Text = codigo
 
         Assert.Equal(2, p.DataGridView10.RowCount)
-        Assert.True(Fila(p.DataGridView10, 2, primero) >= 0)
-        Assert.True(Fila(p.DataGridView10, 2, segundo) >= 0)
+        Assert.True(BaseDatos.Fila(p.DataGridView10, 2, primero) >= 0)
+        Assert.True(BaseDatos.Fila(p.DataGridView10, 2, segundo) >= 0)
         Assert.Equal("45.00", p.Label99.Text)
         Assert.Equal("12.00", p.Label101.Text)
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Purchase order to a supplier: the supplier (PROVEEDOR, VEN_LISTADOS option 51), the lines
+''' Purchase order to a supplier: the supplier (PROVEEDOR, VEN_LISTADOS option 162), the lines
 ''' (product, quantity and cost; products from ListadoProductoPTableAdapter), saved with
 ''' GUARDADO_PEDIDO (VEN_GUARDADOP, TipoCom "P", one call per line) and printed with
 ''' ReporteDocumento_M_IP.
@@ -12,10 +12,10 @@ Public Class Pedido
     End Sub
 
     Public Sub Listar_Proveedores()
-        Principal2.objentidade.OpcionListado = 51
+        Principal2.objentidade.OpcionListado = 162
         Principal2.objentidade.Buscar = ""
         ComboBox1.DataSource = Principal2.objnegocio.VEN_LISTADO(Principal2.objentidade)
-        ComboBox1.DisplayMember = "EMPRESA"
+        ComboBox1.DisplayMember = "DESCRIPCION"
         ComboBox1.ValueMember = "CODIGO"
     End Sub
 

@@ -163,7 +163,7 @@ Public Class DialogosOtrosTests
         Assert.Equal(pedidos, CInt(BaseDatos.Consultar("SELECT COUNT(*) FROM STCOMP").Rows(0)(0)))
 
         dialogo.Listar_Proveedores()
-        Assert.Equal("PROVEEDOR GENERAL", Convert.ToString(CType(dialogo.ComboBox1.DataSource, DataTable).Rows(0)("EMPRESA")))
+        Assert.Equal("PROVEEDOR GENERAL", Convert.ToString(CType(dialogo.ComboBox1.DataSource, DataTable).Rows(0)("DESCRIPCION")))
         For Each codigo In {uno, dos}
             dialogo.TextBox1.Text = codigo
             dialogo.Listar_Productos()

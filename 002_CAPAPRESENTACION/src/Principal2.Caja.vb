@@ -103,6 +103,7 @@ Partial Public Class Principal2
             PictureBox26.Image = imagen
             PictureBox26.Visible = True
         End If
+        PictureBox27.Visible = imagen Is Nothing
     End Sub
 
     Private Sub Button35_Click(sender As System.Object, e As System.EventArgs) Handles Button35.Click
@@ -150,7 +151,7 @@ Partial Public Class Principal2
         txtnota5.Text = CNota5.Text
         Calcular_Totales()
         Mostrar_Numero_Ticket()
-        PictureBox26.Visible = False
+        Mostrar_Imagen_Fila(Nothing)
         TxtCodigoBarra.Text = ""
         TxtCodigoBarra.Focus()
     End Sub

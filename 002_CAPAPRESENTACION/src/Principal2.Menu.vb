@@ -64,12 +64,14 @@ Partial Public Class Principal2
     End Sub
 
     ''' <summary>
-    ''' F4 Clientes: the catalogue is loaded when it is the page shown.
+    ''' F4 Clientes: the catalogue, or the account of the selected customer, is loaded when it is the page shown.
     ''' </summary>
     Public Sub Menu_Opcion_4()
         If Seleccionar_Seccion(3, "CLIENTES") Then
             If TabControl3.SelectedIndex = 0 Then
                 Mostrar_Clientes()
+            ElseIf TabControl3.SelectedIndex = 3 Then
+                Mostrar_Cuenta_Cliente()
             End If
         End If
     End Sub
@@ -267,7 +269,8 @@ Partial Public Class Principal2
 
     ''' <summary>
     ''' The account of the customer selected in the catalogue, on the Créditos / Abonos page
-    ''' (TabPage26): Label232 its code, its limit, available credit and balance, and its statement
+    ''' (TabPage26): the catalogue is read again and keeps that customer selected, then Label232
+    ''' its code, its limit, available credit and balance as they stand, and its statement
     ''' (VEN_LISTADOS option 141: 0 FECHA, 1 TIPO, 2 DOCUMENTO, 3 USUARIO, 4 VENTA, 5 ABONO, 6 SALDO)
     ''' with the sums of its sales (Label234) and payments (Label239).
     ''' </summary>
@@ -275,7 +278,16 @@ Partial Public Class Principal2
         If DataGridView1.CurrentRow Is Nothing Then
             Exit Sub
         End If
-        Dim fila As DataGridViewRow = DataGridView1.CurrentRow
+        Dim codigo As String = Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value)
+        Mostrar_Clientes()
+        Dim fila As DataGridViewRow = Nothing
+        For Each f As DataGridViewRow In DataGridView1.Rows
+            If Convert.ToString(f.Cells(0).Value) = codigo Then fila = f
+        Next
+        If fila Is Nothing Then
+            Exit Sub
+        End If
+        DataGridView1.CurrentCell = fila.Cells(1)
         Label232.Text = Convert.ToString(fila.Cells(0).Value)
         Label233.Text = "Cliente : " & Convert.ToString(fila.Cells(1).Value)
         Label227.Text = CDbl(fila.Cells(5).Value).ToString("##,##0.00")

@@ -197,6 +197,31 @@ Public Class CajaTests
     End Sub
 
     <Fact>
+    Public Sub ImagenDeLaFila_SeMuestraEnLugarDeLaDeNoDisponible()
+        CAPA_PRESENTACION.My.MyProject.Forms.Login2.LOADC()
+        Assert.True(CAPA_PRESENTACION.My.MyProject.Forms.Login2.Ingresar("ADMIN", "admin"))
+        p.Show()
+        p.Menu_Opcion_1()
+        Dim codigo = NuevoProducto(15D, 5D)
+        Dim imagen As New IO.MemoryStream
+        Using b As New System.Drawing.Bitmap(2, 2)
+            b.Save(imagen, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim objentidade As New CAPA_ENTIDAD.Ventas
+        objentidade.OpcionRegistro = 1
+        objentidade.dato1 = codigo
+        objentidade.FOTO = imagen.ToArray()
+        objnegocio.VEN_REGISTROIMAGEN(objentidade)
+
+        Agregar(codigo)
+        Assert.True(p.PictureBox26.Visible)
+        Assert.False(p.PictureBox27.Visible)
+        p.Nueva_Venta()
+        Assert.False(p.PictureBox26.Visible)
+        Assert.True(p.PictureBox27.Visible)
+    End Sub
+
+    <Fact>
     Public Sub DetalleProducto_MuestraCategoriaExistenciaYPrecios()
         Dim codigo = NuevoProducto(15D, 6D, 13D, 3D)
         Dim detalle = p.Detalle_Producto(codigo)

@@ -224,6 +224,13 @@ Public Class MenuClientesTests
         Assert.Equal(Texto(30D), p.Label234.Text)
         Assert.Equal(Texto(10D), p.Label239.Text)
 
+        ' Un abono despues: F4 vuelve a la cuenta y la muestra como esta en la base.
+        Abono(cliente, nombre, 5D)
+        p.Menu_Opcion_4()
+        Assert.Equal(Texto(15D), p.Label229.Text)
+        Assert.Equal(Texto(985D), p.Label224.Text)
+        Assert.Equal(cliente, p.Label232.Text)
+
         ' PictureBox58: ReporteClientes con el filtro de txtbuscarcliente.
         Dim clientes As New CAPA_PRESENTACION.ReporteClientes
         clientes.Show()
@@ -240,7 +247,7 @@ Public Class MenuClientesTests
         estado.Show()
         Try
             Dim filas As DataTable = estado.BD_GalronexDataSet.Tables("EstadoCuentaCliente")
-            Assert.Equal(2, filas.Rows.Count)
+            Assert.Equal(3, filas.Rows.Count)
             For Each fila As DataRow In filas.Rows
                 Assert.Equal(cliente, Convert.ToString(fila("CodClie")))
             Next

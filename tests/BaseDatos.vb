@@ -84,6 +84,15 @@ Public Class BaseDatos
         Return (prefijo & Guid.NewGuid().ToString("N")).Substring(0, 10).ToUpperInvariant()
     End Function
 
+    ''' <summary>Una imagen PNG de 2 x 2, como la que MtnProducto guarda.</summary>
+    Public Shared Function ImagenPng() As Byte()
+        Dim imagen As New IO.MemoryStream
+        Using b As New System.Drawing.Bitmap(2, 2)
+            b.Save(imagen, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return imagen.ToArray()
+    End Function
+
     ''' <summary>La existencia del producto en todos los almacenes.</summary>
     Public Shared Function Existencia(codigo As String) As Decimal
         Return CDec(Consultar("SELECT ISNULL(SUM(Existen), 0) FROM STEXIS WHERE CodProd = @p0", codigo).Rows(0)(0))

@@ -203,14 +203,10 @@ Public Class CajaTests
         p.Show()
         p.Menu_Opcion_1()
         Dim codigo = NuevoProducto(15D, 5D)
-        Dim imagen As New IO.MemoryStream
-        Using b As New System.Drawing.Bitmap(2, 2)
-            b.Save(imagen, System.Drawing.Imaging.ImageFormat.Png)
-        End Using
         Dim objentidade As New CAPA_ENTIDAD.Ventas
         objentidade.OpcionRegistro = 1
         objentidade.dato1 = codigo
-        objentidade.FOTO = imagen.ToArray()
+        objentidade.FOTO = BaseDatos.ImagenPng()
         objnegocio.VEN_REGISTROIMAGEN(objentidade)
 
         Agregar(codigo)

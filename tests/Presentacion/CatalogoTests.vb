@@ -64,17 +64,13 @@ Public Class CatalogoTests
     <Fact>
     Public Sub Producto_AgregadoModificadoYListadoConSusTotales()
         Dim codigo = BaseDatos.CodigoUnico("C")
-        Dim imagen As New IO.MemoryStream
-        Using b As New System.Drawing.Bitmap(2, 2)
-            b.Save(imagen, System.Drawing.Imaging.ImageFormat.Png)
-        End Using
         Dim f As New CAPA_PRESENTACION.MtnProducto
         f.Nuevo_Producto()
         f.TextBox1.Text = codigo
         f.TextBox3.Text = "PRODUCTO " & codigo
         f.TextBox5.Text = "10"
         f.TextBox6.Text = "15"
-        f.ImagenProducto = imagen.ToArray()
+        f.ImagenProducto = BaseDatos.ImagenPng()
         Assert.Equal("", f.Guardar_Producto())
         Assert.False(IsDBNull(BaseDatos.Consultar("SELECT Imagen FROM STIPRD WHERE CodProd = @p0", codigo).Rows(0)(0)))
 

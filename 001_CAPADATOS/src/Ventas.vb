@@ -236,7 +236,7 @@ Public Class Ventas
     ''' <summary>
     ''' Generic save through VEN_REGISTROS, where OpcionRegistro selects the action. Open sits
     ''' before the Try, so a connection failure reaches the caller. A failure during the call is
-    ''' only shown in a message box, and the caller continues as though it succeeded.
+    ''' shown in a message box and then rethrown to the caller.
     ''' </summary>
     Public Sub VEN_REGISTROS(ByVal obj As CAPA_ENTIDAD.Ventas)
         Dim cadena As String = ""
@@ -275,6 +275,7 @@ Public Class Ventas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
 
         Finally
             If ConectarBase.State = ConnectionState.Open Then
@@ -434,8 +435,8 @@ Public Class Ventas
 
     ''' <summary>
     ''' Saves an inventory movement through VEN_GUARDADOI. Header fields and line fields, such
-    ''' as EncabeDetalle and nrolinea, travel together on every call. Failures are only shown in
-    ''' a message box.
+    ''' as EncabeDetalle and nrolinea, travel together on every call. Failures are shown in a
+    ''' message box and then rethrown to the caller.
     ''' </summary>
     Public Sub GUARDADO_INVENTARIO(ByVal obj As CAPA_ENTIDAD.Ventas)
         Dim cadena As String = ""
@@ -478,6 +479,7 @@ Public Class Ventas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
 
         Finally
             If ConectarBase.State = ConnectionState.Open Then
@@ -527,6 +529,7 @@ Public Class Ventas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
 
         Finally
             If ConectarBase.State = ConnectionState.Open Then
@@ -594,6 +597,7 @@ Public Class Ventas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
 
         Finally
             If ConectarBase.State = ConnectionState.Open Then
@@ -656,6 +660,7 @@ Public Class Ventas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
 
         Finally
             If ConectarBase.State = ConnectionState.Open Then
@@ -720,6 +725,7 @@ Public Class Ventas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
 
         Finally
             If ConectarBase.State = ConnectionState.Open Then
@@ -782,6 +788,7 @@ Public Class Ventas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
 
         Finally
             If ConectarBase.State = ConnectionState.Open Then

@@ -77,7 +77,7 @@ Public Class Conexion
                         My.Computer.FileSystem.WriteAllText(filename, nuevasconexionesencriptadas, False)
 
                     Catch ex As Exception
-
+                        Throw
                     End Try
 
                     MsgBox("Datos Guardados Correctamento", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Correcto")

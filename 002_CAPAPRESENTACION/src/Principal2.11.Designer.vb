@@ -29,7 +29,7 @@ Partial Class Principal2
         TextBox16.Font = New System.Drawing.Font("Gadugi", 14.25!, System.Drawing.FontStyle.Bold)
         TextBox16.Location = New System.Drawing.Point(598, 170)
         TextBox16.MaxLength = 15
-        TextBox16.Multiline = True
+        TextBox16.Multiline = False
         TextBox16.Name = "TextBox16"
         TextBox16.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         TextBox16.Size = New System.Drawing.Size(162, 27)
@@ -47,7 +47,7 @@ Partial Class Principal2
         TextBox15.Font = New System.Drawing.Font("Gadugi", 14.25!, System.Drawing.FontStyle.Bold)
         TextBox15.Location = New System.Drawing.Point(598, 130)
         TextBox15.MaxLength = 15
-        TextBox15.Multiline = True
+        TextBox15.Multiline = False
         TextBox15.Name = "TextBox15"
         TextBox15.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         TextBox15.Size = New System.Drawing.Size(162, 27)

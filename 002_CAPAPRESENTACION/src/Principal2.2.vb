@@ -10,11 +10,11 @@ Partial Public Class Principal2
             ' without asking for the supervisor password. Any other value sends the user through
             ' the password branch below.
             If DataGridView24.Rows(0).Cells(35).Value = 1 Then
-                Dim numero As Integer
+                Dim numero As Integer = -1
 
                 Try
                     ' If reading the current row throws, the exception is swallowed and numero
-                    ' keeps the Integer default of 0.
+                    ' keeps its initial value of -1, so the handler exits below.
                     numero = txtsaldoDataGrid.CurrentRow.Index
                 Catch ex As Exception
 
@@ -54,7 +54,7 @@ Partial Public Class Principal2
 
                     ' This block is the same as the no-password branch above. A change to the row
                     ' checks must be made in both places.
-                    Dim numero As Integer
+                    Dim numero As Integer = -1
 
                     Try
                         numero = txtsaldoDataGrid.CurrentRow.Index
@@ -189,16 +189,16 @@ Partial Public Class Principal2
         ' each side, so the borders stay visible.
         r2.X += 1
         r2.Y += 0
-        e.Graphics.FillRectangle(New SolidBrush(Color.White), r2)
-        e.Graphics.DrawString("DETALLES", DataGridView36.ColumnHeadersDefaultCellStyle.Font, New SolidBrush(Color.Black), r2, stringFormat)
+        e.Graphics.FillRectangle(Brushes.White, r2)
+        e.Graphics.DrawString("DETALLES", DataGridView36.ColumnHeadersDefaultCellStyle.Font, Brushes.Black, r2, stringFormat)
 
         Dim r4 As Rectangle = DataGridView36.GetCellDisplayRectangle(6, -1, True)
         r4.Width = DataGridView36.GetCellDisplayRectangle(6, -1, True).Width + DataGridView36.GetCellDisplayRectangle(7, -1, True).Width + DataGridView36.GetCellDisplayRectangle(8, -1, True).Width - 2
         r4.Height = altocolumnaencavbezado
         r4.X += 1
         r4.Y += 0
-        e.Graphics.FillRectangle(New SolidBrush(Color.White), r4)
-        e.Graphics.DrawString("ENTRADAS", DataGridView36.ColumnHeadersDefaultCellStyle.Font, New SolidBrush(Color.Black), r4, stringFormat)
+        e.Graphics.FillRectangle(Brushes.White, r4)
+        e.Graphics.DrawString("ENTRADAS", DataGridView36.ColumnHeadersDefaultCellStyle.Font, Brushes.Black, r4, stringFormat)
 
 
         Dim r6 As Rectangle = DataGridView36.GetCellDisplayRectangle(9, -1, True)
@@ -206,16 +206,17 @@ Partial Public Class Principal2
         r6.Height = altocolumnaencavbezado
         r6.X += 1
         r6.Y += 0
-        e.Graphics.FillRectangle(New SolidBrush(Color.White), r6)
-        e.Graphics.DrawString("SALIDAS", DataGridView36.ColumnHeadersDefaultCellStyle.Font, New SolidBrush(Color.Black), r6, stringFormat)
+        e.Graphics.FillRectangle(Brushes.White, r6)
+        e.Graphics.DrawString("SALIDAS", DataGridView36.ColumnHeadersDefaultCellStyle.Font, Brushes.Black, r6, stringFormat)
 
         Dim r7 As Rectangle = DataGridView36.GetCellDisplayRectangle(12, -1, True)
         r7.Width = DataGridView36.GetCellDisplayRectangle(12, -1, True).Width + DataGridView36.GetCellDisplayRectangle(13, -1, True).Width + DataGridView36.GetCellDisplayRectangle(14, -1, True).Width - 2
         r7.Height = altocolumnaencavbezado
         r7.X += 1
         r7.Y += 0
-        e.Graphics.FillRectangle(New SolidBrush(Color.White), r7)
-        e.Graphics.DrawString("EXISTENCIA FINAL", DataGridView36.ColumnHeadersDefaultCellStyle.Font, New SolidBrush(Color.Black), r7, stringFormat)
+        e.Graphics.FillRectangle(Brushes.White, r7)
+        e.Graphics.DrawString("EXISTENCIA FINAL", DataGridView36.ColumnHeadersDefaultCellStyle.Font, Brushes.Black, r7, stringFormat)
+        stringFormat.Dispose()
     End Sub
 
 

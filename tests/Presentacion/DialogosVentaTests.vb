@@ -112,6 +112,26 @@ Public Class DialogosVentaTests
         Assert.Equal(15.5D, CDec(renglon.Cells(5).Value))
         Assert.Equal(31D, CDec(renglon.Cells(6).Value))
         Assert.Equal("31.00", p.Label82.Text)
+
+        ' Sin renglon actual, Button10 de la caja no abre el dialogo.
+        Assert.True(CAPA_PRESENTACION.My.MyProject.Forms.Login2.Ingresar("ADMIN", "admin"))
+        p.Show()
+        p.Menu_Opcion_1()
+        Assert.Equal(1, p.Agregar_Producto_Venta(codigo))
+        p.txtsaldoDataGrid.CurrentCell = Nothing
+        Dim abierto = False
+        Dim cerrar As EventHandler = Sub(s, e)
+                                         abierto = True
+                                         CType(s, Form).Close()
+                                     End Sub
+        dialogo = CAPA_PRESENTACION.My.MyProject.Forms.PreciosVenta12
+        AddHandler dialogo.Shown, cerrar
+        Try
+            p.Button10.PerformClick()
+        Finally
+            RemoveHandler dialogo.Shown, cerrar
+        End Try
+        Assert.False(abierto)
     End Sub
 
     ' Con opcionlistadoCliente 0 (Button63) el cliente buscado y elegido pasa a la venta con su

@@ -67,21 +67,23 @@ Public Class ReporteCotizacion2
         Try
             ' 1 prints straight to the printer without showing this window; any other value opens
             ' the modal preview.
+            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_Cotizacion2.rdlc")
             If nope = 1 Then
                 Dim report As New LocalReport
                 'Relacionar con el reporte con rdlc
-                report.ReportPath = "..\..\Reportes\Report_Cotizacion2.rdlc"
+                If IO.File.Exists(rutaReporte) Then report.ReportPath = rutaReporte Else report.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
                 report.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1()))
                 report.DataSources.Add(New ReportDataSource("DataSet2", DatosTabla2()))
                 report.DataSources.Add(New ReportDataSource("DataSet3", DatosTabla3()))
                 Dim RPT As New Impresor
                 RPT.Imprime(report)
+                report.Dispose()
             Else
                 'relacion con el reporte
                 ReportViewer1.ProcessingMode = ProcessingMode.Local
-                ' A relative ReportPath resolves against the current working directory and
+                ' The report file is resolved against the application folder; when it exists it
                 ' replaces the embedded report set in the designer.
-                ReportViewer1.LocalReport.ReportPath = "..\..\Reportes\Report_Cotizacion2.rdlc"
+                If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte
                 ' Clear drops the three binding-source entries added in the designer, so each
                 ' DataSet name is registered only once.
                 ReportViewer1.LocalReport.DataSources.Clear()

@@ -62,12 +62,13 @@ Public Class ReporteDevolucion
     ''' </summary>
     Public Sub reporte_Boleta(ByVal nope As Integer)
         Try
+            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_Devolucion.rdlc")
             If nope = 1 Then
                 Dim reportedir As Microsoft.Reporting.WinForms.LocalReport
                 reportedir = New Microsoft.Reporting.WinForms.LocalReport
-                ' This relative path is resolved against the current working directory, not the
-                ' executable's folder.
-                reportedir.ReportPath = "..\..\Reportes\Report_Devolucion.rdlc"
+                ' The report file is resolved against the application folder; without it the
+                ' embedded report set in the designer is used.
+                If IO.File.Exists(rutaReporte) Then reportedir.ReportPath = rutaReporte Else reportedir.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
                 ' The names DataSet1 to DataSet3 must match the dataset names inside the RDLC
                 ' file.
                 reportedir.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", DatosTabla1()))
@@ -77,10 +78,11 @@ Public Class ReporteDevolucion
                 Dim imp As Impresor
                 imp = New Impresor
                 imp.Imprime(reportedir)
+                reportedir.Dispose()
 
             Else
                 ReportViewer1.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
-                ReportViewer1.LocalReport.ReportPath = "..\..\Reportes\Report_Devolucion.rdlc"
+                If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte
                 ' This drops the sources the designer added, so the names are not registered
                 ' twice.
                 ReportViewer1.LocalReport.DataSources.Clear()

@@ -70,6 +70,7 @@ Namespace Microsoft.Reporting.WinForms
     End Class
 
     Public Class LocalReport
+        Implements IDisposable
         Private ReadOnly fuentes As New ReportDataSourceCollection()
         Friend ReadOnly Parametros As New List(Of ReportParameter)
 
@@ -81,6 +82,10 @@ Namespace Microsoft.Reporting.WinForms
                 Return fuentes
             End Get
         End Property
+
+        ' Nothing is held open here.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
         ' A parameter set again under the same name replaces the earlier value.
         Public Sub SetParameters(parameter As ReportParameter)

@@ -64,19 +64,22 @@ Public Class ReporteTicket2
     ''' </summary>
     Public Sub reporte_Boleta(nope As Integer)
         Try
+            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_Ticket2.rdlc")
             If nope = 1 Then
                 Dim JOSI As New LocalReport
-                ' This relative path resolves against the current working directory.
-                JOSI.ReportPath = "..\..\Reportes\Report_Ticket2.rdlc"
+                ' The report file is resolved against the application folder; without it the
+                ' embedded report set in the designer is used.
+                If IO.File.Exists(rutaReporte) Then JOSI.ReportPath = rutaReporte Else JOSI.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
                 ' These names must match the datasets declared in the rdlc file.
                 JOSI.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1))
                 JOSI.DataSources.Add(New ReportDataSource("DataSet2", DatosTabla2))
                 JOSI.DataSources.Add(New ReportDataSource("DataSet3", DatosTabla3))
                 Dim nuera As New Impresor
                 nuera.Imprime1(JOSI)
+                JOSI.Dispose()
             Else
                 ReportViewer1.ProcessingMode = ProcessingMode.Local
-                ReportViewer1.LocalReport.ReportPath = "..\..\Reportes\Report_Ticket2.rdlc"
+                If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte
                 ' Drops the designer-bound sources so each name is added only once.
                 ReportViewer1.LocalReport.DataSources.Clear()
                 ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1))

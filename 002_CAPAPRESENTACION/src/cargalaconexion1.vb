@@ -49,6 +49,8 @@ Module cargalaconexion1
             vb = "s"
             escala22 = vb
             Exit Function
+        Finally
+            conexion1.Dispose()
         End Try
     End Function
 

@@ -60,9 +60,12 @@ Public Class ReporteCierreCaja
     ''' </summary>
     Public Sub reporte_Boleta(ByVal nope As Integer)
         Try
+            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_CierreCaja.rdlc")
             If nope = 1 Then
                 Dim reporte1 As New LocalReport()
-                reporte1.ReportPath = "..\..\Reportes\Report_CierreCaja.rdlc"
+                ' The report file is resolved against the application folder; without it the
+                ' embedded report set in the designer is used.
+                If IO.File.Exists(rutaReporte) Then reporte1.ReportPath = rutaReporte Else reporte1.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
 
                 reporte1.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1()))
 
@@ -70,10 +73,11 @@ Public Class ReporteCierreCaja
 
                 Dim imp As New Impresor
                 imp.Imprime(reporte1)
+                reporte1.Dispose()
             Else
                 Me.ReportViewer1.ProcessingMode = ProcessingMode.Local
 
-                Me.ReportViewer1.LocalReport.ReportPath = "..\..\Reportes\Report_CierreCaja.rdlc"
+                If IO.File.Exists(rutaReporte) Then Me.ReportViewer1.LocalReport.ReportPath = rutaReporte
                 ' The designer already added DataSet1 and DataSet2, so clearing first avoids
                 ' duplicate data source names.
                 Me.ReportViewer1.LocalReport.DataSources.Clear()

@@ -61,20 +61,22 @@ Public Class ReporteTicket
     ''' </summary>
     Sub reporte_Boleta(ByVal nope As Integer)
         Try
+            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_Ticket.rdlc")
             If nope = 1 Then
                 Dim Reporte_Boleta As LocalReport
                 Reporte_Boleta = New LocalReport
-                Reporte_Boleta.ReportPath = "..\..\Reportes\Report_Ticket.rdlc"
+                ' The report file is resolved against the application folder; without it the
+                ' embedded report set in the designer is used.
+                If IO.File.Exists(rutaReporte) Then Reporte_Boleta.ReportPath = rutaReporte Else Reporte_Boleta.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
                 Reporte_Boleta.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1))
                 Reporte_Boleta.DataSources.Add(New ReportDataSource("DataSet2", DatosTabla2))
                 Reporte_Boleta.DataSources.Add(New ReportDataSource("DataSet3", DatosTabla3))
                 Dim impresor As New Impresor
                 impresor.Imprime(Reporte_Boleta)
+                Reporte_Boleta.Dispose()
             Else
                 ReportViewer1.ProcessingMode = Reporting.WinForms.ProcessingMode.Local
-                ' This relative path resolves against the process working directory, so the .rdlc
-                ' must sit two folders above it.
-                ReportViewer1.LocalReport.ReportPath = "..\..\Reportes\Report_Ticket.rdlc"
+                If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte
                 ' The designer already registers DataSet1 to DataSet3, so clearing first keeps
                 ' each name registered once.
                 ReportViewer1.LocalReport.DataSources.Clear()

@@ -17,7 +17,7 @@ Public Class ReporteCierreCaja
     End Sub
 
 
-    Private Sub ReporteTicket_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteCierreCaja_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case System.Windows.Forms.Keys.Escape
                 Me.Close()
@@ -95,7 +95,7 @@ Public Class ReporteCierreCaja
             MsgBox(ex.Message & vbCr & "Comuniquese con el Administrador", MsgBoxStyle.Exclamation, "Mensaje")
         End Try
     End Sub
-    Private Sub ReporteCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteCierreCaja_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CierreCajaTableAdapter.Connection.ConnectionString = Datos.mm
         CierreCajaTableAdapter.Fill(Me.BD_GalronexDataSet.CierreCaja, CInt(Datos.reportenumerodeturno), Datos.reportecodigousuario)
 

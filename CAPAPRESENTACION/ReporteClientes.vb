@@ -1,7 +1,7 @@
 Imports System.Data.Odbc
 Public Class ReporteClientes
 
-    Private Sub ReporteCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteClientes_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.SACONFTableAdapter.Connection.ConnectionString = Datos.mm
         Me.SACONFTableAdapter.Fill(Me.BD_GalronexDataSet.SACONF)

@@ -22,7 +22,7 @@ Public Class ReporteCotizacion2
 
 #Region "teclas"
 
-    Private Sub ReporteCotizacion_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteCotizacion2_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
                 Me.Close()
@@ -106,7 +106,7 @@ Public Class ReporteCotizacion2
 
 #Region "cargar reporte"
 
-    Private Sub ReporteCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteCotizacion2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'relacion con el reporte
         'esta instruccion llena el dataset con los datos devueltos de la consulta
         Me.Detalle_VentaTableAdapter.Connection.ConnectionString = Datos.mm

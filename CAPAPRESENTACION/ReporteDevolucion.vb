@@ -19,7 +19,7 @@ Public Class ReporteDevolucion
         SendMessage(Me.Handle, WM_SYSCOMMAND, MOUSE_MOVE, 0)
     End Sub
 
-    Private Sub ReporteTicket_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteDevolucion_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case (e.KeyData)
             ' KeyPreview is set on the form, so Escape closes it even when the viewer has focus.
             Case Keys.Escape : Close() : Me.Dispose()
@@ -103,7 +103,7 @@ Public Class ReporteDevolucion
         End Try
     End Sub
 
-    Private Sub ReporteCliente_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ReporteDevolucion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Detalle_VentaTableAdapter.Connection.ConnectionString = Datos.mm
         Me.Detalle_VentaTableAdapter.Fill(Me.BD_GalronexDataSet.Detalle_Venta, "B", Datos.numerodedocumento)
 

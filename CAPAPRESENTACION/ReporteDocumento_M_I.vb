@@ -1,6 +1,6 @@
 Imports CAPA_PRESENTACION.Datos
 Public Class ReporteDocumento_M_I
-    Private Sub ReporteCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteDocumento_M_I_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Each adapter has its own connection, so the connection string must be set before each
         ' Fill.
         Me.DetalleInventarioTableAdapter.Connection.ConnectionString = mm

@@ -4,7 +4,7 @@ Imports CAPA_ENTIDAD
 Imports System.Drawing.Printing
 Imports Microsoft.Reporting.WinForms
 Public Class ReporteDocumento_M_IP
-    Private Sub ReporteCliente_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ReporteDocumento_M_IP_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Each adapter gets this connection string before its Fill, so the designer default is not
         ' used.
         Me.DetalleInventarioPTableAdapter.Connection.ConnectionString = Datos.mm
@@ -17,7 +17,7 @@ Public Class ReporteDocumento_M_IP
         ' designer's binding sources named DataSet1 to DataSet3.
         ReportViewer1.RefreshReport()
     End Sub
-    Private Sub ReporteDocumento_M_I_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteDocumento_M_IP_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' This fires even while the report viewer has focus, because the form sets KeyPreview.
         Select Case e.KeyData
             Case Keys.Escape

@@ -1,5 +1,5 @@
 Public Class ReporteDocumento_M_IT 
-    Private Sub ReporteCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteDocumento_M_IT_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Each adapter gets mm before its own Fill, so all three tables read the same database.
         Me.DetalleInventarioTableAdapter.Connection.ConnectionString = mm
         Me.DetalleInventarioTableAdapter.Fill(Me.BD_GalronexDataSet.DetalleInventario, TipodeOperacionReporte, NumeroDocumentoInventario)
@@ -14,7 +14,7 @@ Public Class ReporteDocumento_M_IT
     ''' <summary>
     ''' KeyPreview lets Escape reach here while the viewer has focus.
     ''' </summary>
-    Private Sub ReporteDocumento_M_I_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub ReporteDocumento_M_IT_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
                 Me.Close()

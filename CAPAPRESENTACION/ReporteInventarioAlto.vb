@@ -5,7 +5,7 @@ Public Class ReporteInventarioAlto
     ''' <summary>
     ''' KeyPreview lets the form see Escape even while the report viewer has focus.
     ''' </summary>
-    Private Sub ReporteInventarioBajo_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteInventarioAlto_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
                 Me.Close()
@@ -13,7 +13,7 @@ Public Class ReporteInventarioAlto
         End Select
     End Sub
 
-    Private Sub ReporteCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteInventarioAlto_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim reportDataSource2 As New Microsoft.Reporting.WinForms.ReportDataSource
         Dim lista As New List(Of CAPA_ENTIDAD.ReporteDatos)
         Dim comando As String

@@ -14,7 +14,7 @@ Public Class ReporteInventarioBajo
     ''' Fills the report when the form opens, reading Principal2's grid and Label103 at that moment,
     ''' so the report shows what the main screen held then.
     ''' </summary>
-    Private Sub ReporteCliente_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub ReporteInventarioBajo_Load(sender As Object, e As EventArgs) Handles Me.Load
         '------------------------------------------------------GRILLA---------------------------------------------
         Dim dataSource2 As New ReportDataSource
         Dim lista2 As New List(Of CAPA_ENTIDAD.ReporteDatos)

@@ -5,7 +5,7 @@ Imports Microsoft.Reporting.WinForms
 Imports System.Drawing.Printing
 Public Class ReporteKardex
     Public objentidade1 As New ReporteDatos
-    Private Sub ReporteTransaccionesV_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteKardex_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim key As Keys = e.KeyData
         Select Case key
             Case Keys.Escape
@@ -15,7 +15,7 @@ Public Class ReporteKardex
     End Sub
 
   
-    Private Sub ReporteTransaccionesV_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteKardex_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Dim dataset As New ReportDataSource
 
         Dim orderdetails As New List(Of ReporteDatos)

@@ -4,7 +4,7 @@ Imports Microsoft.Reporting.WinForms
 Imports System.Drawing.Printing
 Public Class ReporteMovimientoInventarioP
     Public objentidade1 As New ReporteDatos
-    Private Sub ReporteTransaccionesV_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteMovimientoInventarioP_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Dim tecla As Keys
         tecla = e.KeyData
         Select Case tecla
@@ -13,7 +13,7 @@ Public Class ReporteMovimientoInventarioP
                 Dispose()
         End Select
     End Sub
-    Private Sub ReporteCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteMovimientoInventarioP_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim SourceData As New ReportDataSource
         Dim DataList = New List(Of ReporteDatos)
 

@@ -3,7 +3,7 @@ Imports CAPA_ENTIDAD
 
 Public Class ReporteProductos
 
-    Private Sub ReporteVentaProductos_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub ReporteProductos_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyData
             ' Escape reaches the form because KeyPreview is True.
             Case Keys.Escape
@@ -13,7 +13,7 @@ Public Class ReporteProductos
     End Sub
 
 #Region "cargar reporte"
-    Private Sub ReporteCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteProductos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Dim reportDataSource2 As New Microsoft.Reporting.WinForms.ReportDataSource()
         Dim RP2 As New List(Of CAPA_ENTIDAD.ReporteDatos)

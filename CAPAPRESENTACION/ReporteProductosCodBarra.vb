@@ -28,7 +28,7 @@ End Class
 
 Public Class ReporteProductosCodBarra
 
-    Private Sub ReporteVentaProductos_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteProductosCodBarra_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Escape
                 Me.Close()
@@ -37,7 +37,7 @@ Public Class ReporteProductosCodBarra
     End Sub
 
 
-    Private Sub ReporteCliente_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ReporteProductosCodBarra_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         SACONFTableAdapter.Connection.ConnectionString = mm
         Me.SACONFTableAdapter.Fill(Me.BD_GalronexDataSet.SACONF)

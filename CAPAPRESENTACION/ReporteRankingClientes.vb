@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 Public Class ReporteRankingClientes
     Public objentidade1 As New CAPA_ENTIDAD.ReporteDatos
-    Private Sub ReporteTransaccionesV_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteRankingClientes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             ' 27 is Escape; KeyData includes modifiers, so Shift+Escape does not match. KeyPreview
             ' lets the form see the key before the viewer does.
@@ -13,7 +13,7 @@ Public Class ReporteRankingClientes
 
     End Sub
 
-    Private Sub ReporteTransaccionesV_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteRankingClientes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dataSource1 As New Microsoft.Reporting.WinForms.ReportDataSource
         Dim ReporteEntidad As New List(Of CAPA_ENTIDAD.ReporteDatos)
         ReporteEntidad.Clear()

@@ -94,7 +94,7 @@ Public Class ReporteTicket
         End Try
     End Sub
 
-    Private Sub ReporteCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteTicket_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Detalle_VentaTableAdapter.Connection.ConnectionString = Datos.mm
         Me.Detalle_VentaTableAdapter.Fill(Me.BD_GalronexDataSet.Detalle_Venta, "A", Datos.numerodedocumento)

@@ -96,7 +96,7 @@ Public Class ReporteTicket2
         End Try
     End Sub
 
-    Private Sub ReporteCliente_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ReporteTicket2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Detalle_VentaTableAdapter.Connection.ConnectionString = mm
         Me.Detalle_VentaTableAdapter.Fill(Me.BD_GalronexDataSet.Detalle_Venta, "A", numerodedocumento)
         Me.Encabesado_VentaTableAdapter.Connection.ConnectionString = mm

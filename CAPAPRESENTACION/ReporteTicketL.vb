@@ -12,7 +12,7 @@ Public Class ReporteTicketL
         SendMessage(Me.Handle, WM_SYSCOMMAND, MOUSE_MOVE, 0)
     End Sub
 
-    Private Sub ReporteTicket_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteTicketL_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Dim t As Keys = e.KeyData
         Select Case t
             Case Keys.Escape
@@ -91,7 +91,7 @@ Public Class ReporteTicketL
 
     End Sub
 
-    Private Sub ReporteCliente_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ReporteTicketL_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Detalle_VentaTableAdapter.Connection.ConnectionString = mm
         Detalle_VentaTableAdapter.Fill(BD_GalronexDataSet.Detalle_Venta, "A", numerodedocumento)
 

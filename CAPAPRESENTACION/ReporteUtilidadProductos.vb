@@ -4,7 +4,7 @@ Imports Microsoft.Reporting.WinForms
 Public Class ReporteUtilidadProductos
 
     Public objentidade1 As New ReporteDatos
-    Private Sub ReporteCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteUtilidadProductos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim reportDatasource2 As New Microsoft.Reporting.WinForms.ReportDataSource
         Dim listaReporte As New List(Of ReporteDatos)
         listaReporte.Clear()
@@ -76,7 +76,7 @@ Public Class ReporteUtilidadProductos
     ''' <summary>
     ''' KeyPreview on the form lets Escape arrive here even when a child control has focus.
     ''' </summary>
-    Private Sub ReporteVentaProductos_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub ReporteUtilidadProductos_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         'PARA CERRARLA CON LA TECLA DE ESCAPE
         Select Case (e.KeyData)
             Case Keys.Escape

@@ -6,7 +6,7 @@ Imports Microsoft.Reporting.WinForms
 Public Class ReporteVentaProductos
     Public objentidade1 As New ReporteDatos
 
-    Private Sub ReporteCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReporteVentaProductos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim reportDataSource1 As New Microsoft.Reporting.WinForms.ReportDataSource
         Dim lista As New List(Of CAPA_ENTIDAD.ReporteDatos)
         Dim dato As String

@@ -1,5 +1,5 @@
 Public Class Reporte_EstadoCuenta
-    Private Sub ReporteCliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Reporte_EstadoCuenta_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.SACONFTableAdapter.Connection.ConnectionString = mm
         Me.SACONFTableAdapter.Fill(Me.BD_GalronexDataSet.SACONF)
         Me.EstadoCuentaClienteTableAdapter.Connection.ConnectionString = mm
@@ -11,7 +11,7 @@ Public Class Reporte_EstadoCuenta
     ''' <summary>
     ''' KeyPreview lets Escape reach the form even while the report viewer has focus.
     ''' </summary>
-    Private Sub ReporteDocumento_M_I_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Reporte_EstadoCuenta_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case (e.KeyData)
             Case Keys.Escape
                 Me.Close()

@@ -75,8 +75,8 @@ Public Class ReporteCotizacion2
                 report.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1()))
                 report.DataSources.Add(New ReportDataSource("DataSet2", DatosTabla2()))
                 report.DataSources.Add(New ReportDataSource("DataSet3", DatosTabla3()))
-                Dim RPT As New Impresor
-                RPT.Imprime(report)
+                Dim imp As New Impresor
+                imp.Imprime(report)
                 report.Dispose()
             Else
                 'relacion con el reporte

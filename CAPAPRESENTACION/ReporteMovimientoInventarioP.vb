@@ -19,8 +19,8 @@ Public Class ReporteMovimientoInventarioP
 
         DataList.Clear()
         For i = 0 To Principal2.DataGridView6.RowCount - 1
-            Dim ddd As New ReporteDatos
-            With ddd
+            Dim dato As New ReporteDatos
+            With dato
                 ' Convert.ToString turns empty or DBNull cells into empty strings, so no field is
                 ' Nothing.
                 .d1 = Convert.ToString(Principal2.DataGridView6.Rows(i).Cells(0).Value)
@@ -34,7 +34,7 @@ Public Class ReporteMovimientoInventarioP
                 .d8 = Convert.ToString(Principal2.DataGridView6.Rows(i).Cells(8).Value)
                 .d9 = Convert.ToString(Principal2.DataGridView6.Rows(i).Cells(9).Value)
             End With
-            DataList.Add(ddd)
+            DataList.Add(dato)
         Next
         SourceData.Name = "DataSet2"
         SourceData.Value = DataList

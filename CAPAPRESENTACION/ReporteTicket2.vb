@@ -66,17 +66,17 @@ Public Class ReporteTicket2
         Try
             Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_Ticket2.rdlc")
             If nope = 1 Then
-                Dim JOSI As New LocalReport
+                Dim reporte As New LocalReport
                 ' The report file is resolved against the application folder; without it the
                 ' embedded report set in the designer is used.
-                If IO.File.Exists(rutaReporte) Then JOSI.ReportPath = rutaReporte Else JOSI.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                If IO.File.Exists(rutaReporte) Then reporte.ReportPath = rutaReporte Else reporte.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
                 ' These names must match the datasets declared in the rdlc file.
-                JOSI.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1))
-                JOSI.DataSources.Add(New ReportDataSource("DataSet2", DatosTabla2))
-                JOSI.DataSources.Add(New ReportDataSource("DataSet3", DatosTabla3))
-                Dim nuera As New Impresor
-                nuera.Imprime1(JOSI)
-                JOSI.Dispose()
+                reporte.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1))
+                reporte.DataSources.Add(New ReportDataSource("DataSet2", DatosTabla2))
+                reporte.DataSources.Add(New ReportDataSource("DataSet3", DatosTabla3))
+                Dim imp As New Impresor
+                imp.Imprime1(reporte)
+                reporte.Dispose()
             Else
                 ReportViewer1.ProcessingMode = ProcessingMode.Local
                 If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte

@@ -10,9 +10,9 @@ Public Class ReporteVentaProductos
         Dim reportDataSource1 As New Microsoft.Reporting.WinForms.ReportDataSource
         Dim lista As New List(Of CAPA_ENTIDAD.ReporteDatos)
         Dim dato As String
-        Dim atama As ReportParameter
-        Dim atama1 As ReportParameter
-        Dim atama2 As ReportParameter
+        Dim parfecha1 As ReportParameter
+        Dim parfecha2 As ReportParameter
+        Dim pardato As ReportParameter
         lista.Clear()
 
         For i = 0 To Principal2.DataGridView10.RowCount - 1
@@ -56,12 +56,12 @@ Public Class ReporteVentaProductos
 
 
         ' DateTimePicker6 gives the start date and DateTimePicker5 the end date.
-        atama = New ReportParameter("fecha1", Principal2.DateTimePicker6.Value)
-        atama1 = New ReportParameter("fecha2", Principal2.DateTimePicker5.Value)
-        atama2 = New ReportParameter("dato", dato)
-        Me.ReportViewer1.LocalReport.SetParameters(atama)
-        Me.ReportViewer1.LocalReport.SetParameters(atama1)
-        Me.ReportViewer1.LocalReport.SetParameters(atama2)
+        parfecha1 = New ReportParameter("fecha1", Principal2.DateTimePicker6.Value)
+        parfecha2 = New ReportParameter("fecha2", Principal2.DateTimePicker5.Value)
+        pardato = New ReportParameter("dato", dato)
+        Me.ReportViewer1.LocalReport.SetParameters(parfecha1)
+        Me.ReportViewer1.LocalReport.SetParameters(parfecha2)
+        Me.ReportViewer1.LocalReport.SetParameters(pardato)
         ' This removes the sources added in the designer, so both must be added again; "DataSet1"
         ' and "DataSet2" must match the dataset names in the report.
         Me.ReportViewer1.LocalReport.DataSources.Clear()

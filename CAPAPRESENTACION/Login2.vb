@@ -11,7 +11,7 @@ Public Class Login2
     ''' <summary>
     ''' Reads the first line of WinterPOS.txt from the current directory into Datos.mm and opens a
     ''' connection with it. With no file, or when the connection fails, PictureBox6 (configure the
-    ''' connection) shows. When the catalog has none of the program's tables (escala22 answers
+    ''' connection) shows. When the catalog has none of the program's tables (escalar answers
     ''' "s" because its query fails), they are created from tabla\t1.txt, tabla\t2.txt and every
     ''' file of proc\. Conexion calls this again after it saves the file.
     ''' </summary>
@@ -42,13 +42,13 @@ Public Class Login2
         Label5.Visible = False
 
         ' STCONF holds the company row every report reads; without it the catalog is empty.
-        If escala22("SELECT COUNT(*) FROM STCONF") = "s" Then
-            crea4()
-            crea5()
+        If escalar("SELECT COUNT(*) FROM STCONF") = "s" Then
+            creaTablas()
+            creaFilas()
             Dim carpeta As String = My.Computer.FileSystem.CurrentDirectory & "\proc"
             If My.Computer.FileSystem.DirectoryExists(carpeta) Then
                 For Each procedimiento As String In My.Computer.FileSystem.GetFiles(carpeta).OrderBy(Function(p) p)
-                    crea2(System.IO.Path.GetFileName(procedimiento))
+                    creaProcedimiento(System.IO.Path.GetFileName(procedimiento))
                 Next
             End If
         End If

@@ -12,7 +12,7 @@ Module cargalaconexion1
     ''' Returns the query's first column of the first row as text. Any exception returns "s"
     ''' instead, so a caller cannot tell a failure from a real value of "s".
     ''' </summary>
-    Public Function escala22(ByVal sql As Object) As String
+    Public Function escalar(ByVal sql As Object) As String
         Dim vb As String = ""
         Dim conini As String = ""
         Dim conexion1 As SqlConnection
@@ -47,14 +47,14 @@ Module cargalaconexion1
             Return vbdevolucion
         Catch ex As Exception
             vb = "s"
-            escala22 = vb
+            escalar = vb
             Exit Function
         Finally
             conexion1.Dispose()
         End Try
     End Function
 
-    Public Sub crea4()
+    Public Sub creaTablas()
         Try
             Dim fileReadertabla1 As String = ""
             ' VB has no escape sequences, so "\t1.txt" is the file t1.txt inside the tabla folder.
@@ -80,7 +80,7 @@ Module cargalaconexion1
         End Try
     End Sub
 
-    Public Sub crea5()
+    Public Sub creaFilas()
         Try
             Dim fileReadertabla2 As String = ""
             Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser( _
@@ -104,7 +104,7 @@ Module cargalaconexion1
         End Try
     End Sub
 
-    Public Sub crea2(ByVal bnombre As String)
+    Public Sub creaProcedimiento(ByVal bnombre As String)
         Try
             Dim fileReadertabla1 As Object = ""
             Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser( _

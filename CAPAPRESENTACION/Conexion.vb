@@ -65,8 +65,6 @@ Public Class Conexion
 
                     Dim nuevasconexionesencriptadas As String = CadenaConexion()
 
-                    Dim resultadoencriptar As String = ""
-
                     Try
                         Dim filename As String = My.Computer.FileSystem.CurrentDirectory & "\WinterPOS.txt"
 

@@ -322,17 +322,17 @@ Partial Public Class Principal2
         DataGridView15.Columns(9).Width = 70
         DataGridView15.Columns(10).Width = 110
         DataGridView15.Columns(11).Width = 110
-        Dim varialbetotal As Double
+        Dim total As Double
         If DataGridView15.RowCount > 0 Then
             ' The label takes cell 1 of the first row, which is a column hidden just above.
             Label291.Text = DataGridView15.Rows(0).Cells(1).Value
             ' The total adds cell 11 of every row. For example, 12.5 + 7.5 shows as "20.00" and
             ' 1234.5 as "1,234.50", with the current culture's separators.
             For i As Integer = 0 To DataGridView15.RowCount - 1
-                varialbetotal = varialbetotal + DataGridView15.Rows(i).Cells(11).Value
+                total = total + DataGridView15.Rows(i).Cells(11).Value
             Next
 
-            Label290.Text = varialbetotal.ToString("##,##0.00")
+            Label290.Text = total.ToString("##,##0.00")
 
         Else
             Label291.Text = "-"

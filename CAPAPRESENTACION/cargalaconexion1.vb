@@ -13,7 +13,6 @@ Module cargalaconexion1
     ''' instead, so a caller cannot tell a failure from a real value of "s".
     ''' </summary>
     Public Function escalar(ByVal sql As Object) As String
-        Dim vb As String = ""
         Dim conini As String = ""
         Dim conexion1 As SqlConnection
         'Leer archivo que contiene el servidor y la base
@@ -46,9 +45,7 @@ Module cargalaconexion1
             End If
             Return vbdevolucion
         Catch ex As Exception
-            vb = "s"
-            escalar = vb
-            Exit Function
+            Return "s"
         Finally
             conexion1.Dispose()
         End Try

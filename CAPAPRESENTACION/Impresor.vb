@@ -7,6 +7,15 @@ Public Class Impresor
     Private reporte As Microsoft.Reporting.WinForms.LocalReport
     Private pagina As Integer
 
+    ''' <summary>
+    ''' Pone en reporte el archivo .rdlc de ..\..\Reportes, tomado desde la carpeta del programa, cuando existe;
+    ''' si no, el reporte se queda con la definicion incrustada que ya tiene (la del disenador del formulario).
+    ''' </summary>
+    Public Shared Sub Definir_Reporte(ByVal reporte As Microsoft.Reporting.WinForms.LocalReport, ByVal archivo As String)
+        Dim ruta As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\" & archivo)
+        If IO.File.Exists(ruta) Then reporte.ReportPath = ruta
+    End Sub
+
     Public Sub Imprime(ByVal report As Microsoft.Reporting.WinForms.LocalReport)
         Imprimir(report, Principal2.txtNombreImpresora.Text)
     End Sub

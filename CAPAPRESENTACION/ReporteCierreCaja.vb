@@ -60,12 +60,10 @@ Public Class ReporteCierreCaja
     ''' </summary>
     Public Sub reporte_Boleta(ByVal nope As Integer)
         Try
-            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_CierreCaja.rdlc")
             If nope = 1 Then
                 Dim reporte1 As New LocalReport()
-                ' The report file is resolved against the application folder; without it the
-                ' embedded report set in the designer is used.
-                If IO.File.Exists(rutaReporte) Then reporte1.ReportPath = rutaReporte Else reporte1.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                reporte1.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                Impresor.Definir_Reporte(reporte1, "Report_CierreCaja.rdlc")
 
                 reporte1.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1()))
 
@@ -77,7 +75,7 @@ Public Class ReporteCierreCaja
             Else
                 Me.ReportViewer1.ProcessingMode = ProcessingMode.Local
 
-                If IO.File.Exists(rutaReporte) Then Me.ReportViewer1.LocalReport.ReportPath = rutaReporte
+                Impresor.Definir_Reporte(Me.ReportViewer1.LocalReport, "Report_CierreCaja.rdlc")
                 ' The designer already added DataSet1 and DataSet2, so clearing first avoids
                 ' duplicate data source names.
                 Me.ReportViewer1.LocalReport.DataSources.Clear()

@@ -67,11 +67,11 @@ Public Class ReporteCotizacion2
         Try
             ' 1 prints straight to the printer without showing this window; any other value opens
             ' the modal preview.
-            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_Cotizacion2.rdlc")
             If nope = 1 Then
                 Dim report As New LocalReport
                 'Relacionar con el reporte con rdlc
-                If IO.File.Exists(rutaReporte) Then report.ReportPath = rutaReporte Else report.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                report.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                Impresor.Definir_Reporte(report, "Report_Cotizacion2.rdlc")
                 report.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1()))
                 report.DataSources.Add(New ReportDataSource("DataSet2", DatosTabla2()))
                 report.DataSources.Add(New ReportDataSource("DataSet3", DatosTabla3()))
@@ -83,7 +83,7 @@ Public Class ReporteCotizacion2
                 ReportViewer1.ProcessingMode = ProcessingMode.Local
                 ' The report file is resolved against the application folder; when it exists it
                 ' replaces the embedded report set in the designer.
-                If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte
+                Impresor.Definir_Reporte(ReportViewer1.LocalReport, "Report_Cotizacion2.rdlc")
                 ' Clear drops the three binding-source entries added in the designer, so each
                 ' DataSet name is registered only once.
                 ReportViewer1.LocalReport.DataSources.Clear()

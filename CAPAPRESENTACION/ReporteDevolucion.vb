@@ -62,13 +62,11 @@ Public Class ReporteDevolucion
     ''' </summary>
     Public Sub reporte_Boleta(ByVal nope As Integer)
         Try
-            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_Devolucion.rdlc")
             If nope = 1 Then
                 Dim reportedir As Microsoft.Reporting.WinForms.LocalReport
                 reportedir = New Microsoft.Reporting.WinForms.LocalReport
-                ' The report file is resolved against the application folder; without it the
-                ' embedded report set in the designer is used.
-                If IO.File.Exists(rutaReporte) Then reportedir.ReportPath = rutaReporte Else reportedir.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                reportedir.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                Impresor.Definir_Reporte(reportedir, "Report_Devolucion.rdlc")
                 ' The names DataSet1 to DataSet3 must match the dataset names inside the RDLC
                 ' file.
                 reportedir.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", DatosTabla1()))
@@ -82,7 +80,7 @@ Public Class ReporteDevolucion
 
             Else
                 ReportViewer1.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
-                If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte
+                Impresor.Definir_Reporte(ReportViewer1.LocalReport, "Report_Devolucion.rdlc")
                 ' This drops the sources the designer added, so the names are not registered
                 ' twice.
                 ReportViewer1.LocalReport.DataSources.Clear()

@@ -61,22 +61,20 @@ Public Class ReporteTicket
     ''' </summary>
     Sub reporte_Boleta(ByVal nope As Integer)
         Try
-            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_Ticket.rdlc")
             If nope = 1 Then
                 Dim Reporte_Boleta As LocalReport
                 Reporte_Boleta = New LocalReport
-                ' The report file is resolved against the application folder; without it the
-                ' embedded report set in the designer is used.
-                If IO.File.Exists(rutaReporte) Then Reporte_Boleta.ReportPath = rutaReporte Else Reporte_Boleta.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                Reporte_Boleta.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                Impresor.Definir_Reporte(Reporte_Boleta, "Report_Ticket.rdlc")
                 Reporte_Boleta.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1))
                 Reporte_Boleta.DataSources.Add(New ReportDataSource("DataSet2", DatosTabla2))
                 Reporte_Boleta.DataSources.Add(New ReportDataSource("DataSet3", DatosTabla3))
-                Dim impresor As New Impresor
-                impresor.Imprime(Reporte_Boleta)
+                Dim imp As New Impresor
+                imp.Imprime(Reporte_Boleta)
                 Reporte_Boleta.Dispose()
             Else
                 ReportViewer1.ProcessingMode = Reporting.WinForms.ProcessingMode.Local
-                If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte
+                Impresor.Definir_Reporte(ReportViewer1.LocalReport, "Report_Ticket.rdlc")
                 ' The designer already registers DataSet1 to DataSet3, so clearing first keeps
                 ' each name registered once.
                 ReportViewer1.LocalReport.DataSources.Clear()

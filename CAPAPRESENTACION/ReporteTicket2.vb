@@ -64,12 +64,10 @@ Public Class ReporteTicket2
     ''' </summary>
     Public Sub reporte_Boleta(nope As Integer)
         Try
-            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_Ticket2.rdlc")
             If nope = 1 Then
                 Dim reporte As New LocalReport
-                ' The report file is resolved against the application folder; without it the
-                ' embedded report set in the designer is used.
-                If IO.File.Exists(rutaReporte) Then reporte.ReportPath = rutaReporte Else reporte.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                reporte.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                Impresor.Definir_Reporte(reporte, "Report_Ticket2.rdlc")
                 ' These names must match the datasets declared in the rdlc file.
                 reporte.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1))
                 reporte.DataSources.Add(New ReportDataSource("DataSet2", DatosTabla2))
@@ -79,7 +77,7 @@ Public Class ReporteTicket2
                 reporte.Dispose()
             Else
                 ReportViewer1.ProcessingMode = ProcessingMode.Local
-                If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte
+                Impresor.Definir_Reporte(ReportViewer1.LocalReport, "Report_Ticket2.rdlc")
                 ' Drops the designer-bound sources so each name is added only once.
                 ReportViewer1.LocalReport.DataSources.Clear()
                 ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", DatosTabla1))

@@ -53,12 +53,10 @@ Public Class ReporteTicketL
     ''' </summary>
     Public Sub reporte_Boleta(nope As Integer)
         Try
-            Dim rutaReporte As String = IO.Path.Combine(Application.StartupPath, "..\..\Reportes\Report_TicketL.rdlc")
             If nope = 1 Then
                 Dim reporte As New Microsoft.Reporting.WinForms.LocalReport
-                ' The report file is resolved against the application folder; without it the
-                ' embedded report set in the designer is used.
-                If IO.File.Exists(rutaReporte) Then reporte.ReportPath = rutaReporte Else reporte.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                reporte.ReportEmbeddedResource = ReportViewer1.LocalReport.ReportEmbeddedResource
+                Impresor.Definir_Reporte(reporte, "Report_TicketL.rdlc")
                 ' The names DataSet1 to DataSet3 must match the dataset names declared inside the
                 ' rdlc file.
                 reporte.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", DatosTabla1))
@@ -70,7 +68,7 @@ Public Class ReporteTicketL
                 reporte.Dispose()
             Else
                 ReportViewer1.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
-                If IO.File.Exists(rutaReporte) Then ReportViewer1.LocalReport.ReportPath = rutaReporte
+                Impresor.Definir_Reporte(ReportViewer1.LocalReport, "Report_TicketL.rdlc")
                 ' This drops the three sources the designer bound to BindingSources, so each name
                 ' is registered only once.
                 ReportViewer1.LocalReport.DataSources.Clear()
